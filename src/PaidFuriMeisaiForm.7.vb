@@ -49,6 +49,7 @@ Partial Public Class PaidFuriMeisaiForm
 		Dim MeisaiAdp As New BankPaider.PaiderNewDataSetTableAdapters.PAIDMEISAITableAdapter
 		Dim TmpdDS As PaiderNewDataSet
 		Dim InsRow As DataRow
+		Dim MaxHead, MaxMeisai, HeadMax, MeisaiMax As Integer
 
 		' Kubn 2 is the fee batch under the same nFuriBan; an existing one is reused, so its
 		' totals keep growing across runs.
@@ -637,7 +638,7 @@ Partial Public Class PaidFuriMeisaiForm
 		End With
 
 		'種別コード
-		SbCode = Val(FpSpread1_Sheet2.GetValue(iRow, PNAME.PSB_HIDECODE))
+		SbCode = Val(FpSpread1_Sheet2.GetValue(iRow, ENUM_MEISAI2.S_STATE))
 
 		State = S_StatusInfGet(ToCode, SbCode)
 		CellStateInfSet = State
@@ -683,7 +684,7 @@ Partial Public Class PaidFuriMeisaiForm
 		ComboB.MaxLength = 64
 
 
-		FpSpread1_Sheet1.Columns(PNAME.PSB_FUKA).CellType = ComboB
+		FpSpread1_Sheet1.Columns(ENUM_MEISAI.KOZANAME).CellType = ComboB
 
 	End Sub
 

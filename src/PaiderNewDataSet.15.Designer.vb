@@ -8,7 +8,6 @@ Partial Public Class PaiderNewDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")> _
     Partial Public Class PAIDKOMOKURow
         Inherits Global.System.Data.DataRow
         
