@@ -20,13 +20,13 @@ CREATE TABLE PAIDJISYA (
     Tel varchar(20) NULL,
     Fax varchar(20) NULL,
     ZHasu decimal(1, 0) NULL,
-    Hik_Kin decimal(5, 0) NULL,
+    Hik_Kin decimal(6, 0) NULL,
     Hik_Code decimal(1, 0) NULL,
-    K1_Kin decimal(5, 0) NULL,
+    K1_Kin decimal(9, 0) NULL,
     K1_Code decimal(1, 0) NULL,
-    K2_Kin decimal(5, 0) NULL,
+    K2_Kin decimal(6, 0) NULL,
     K2_Code decimal(1, 0) NULL,
-    K3_Kin decimal(5, 0) NULL,
+    K3_Kin decimal(6, 0) NULL,
     K3_Code decimal(1, 0) NULL,
     K1_DokoDoten decimal(5, 0) NULL,
     K1_DokoTaten decimal(5, 0) NULL,
@@ -71,7 +71,7 @@ CREATE TABLE PAIDKIKAN (
 GO
 
 CREATE TABLE PAIDYOKIN (
-    Code decimal(1, 0) NOT NULL,
+    Code decimal(2, 0) NOT NULL,
     Kana varchar(32) NULL,
     Name varchar(32) NULL,
     RKana varchar(8) NULL,
@@ -171,7 +171,7 @@ GO
 
 CREATE TABLE PAIDFURI (
     Kubun decimal(1, 0) NOT NULL,
-    Code decimal(3, 0) NOT NULL,
+    Code decimal(6, 0) NOT NULL,
     Kana varchar(64) NOT NULL,
     Name varchar(64) NOT NULL,
     Ubin varchar(10) NULL,
@@ -207,7 +207,7 @@ CREATE TABLE PAIDTRKMEISAI (
     Gyo decimal(5, 0) NOT NULL,
     G_Code decimal(5, 0) NULL,
     F_Kubun decimal(1, 0) NULL,
-    F_Code decimal(3, 0) NULL,
+    F_Code decimal(6, 0) NULL,
     CONSTRAINT PK_PAIDTRKMEISAI PRIMARY KEY (Code, Gyo)
 )
 GO
@@ -266,7 +266,7 @@ GO
 
 CREATE TABLE PAIDHEAD (
     Kubn decimal(1, 0) NOT NULL,
-    Ban decimal(6, 0) NOT NULL,
+    Ban decimal(8, 0) NOT NULL,
     IraiDay datetime NULL,
     PayDay datetime NOT NULL,
     SbCode decimal(1, 0) NOT NULL,
@@ -289,14 +289,14 @@ CREATE TABLE PAIDHEAD (
     TbKozaName varchar(40) NULL,
     Tekiyo varchar(64) NULL,
     FuriKin decimal(12, 0) NULL,
-    FuriSu decimal(5, 0) NULL,
+    FuriSu decimal(9, 0) NULL,
     CONSTRAINT PK_PAIDHEAD PRIMARY KEY (Kubn, Ban)
 )
 GO
 
 CREATE TABLE PAIDMEISAI (
     Kubn decimal(1, 0) NOT NULL,
-    Ban decimal(6, 0) NOT NULL,
+    Ban decimal(8, 0) NOT NULL,
     Gyo decimal(5, 0) NOT NULL,
     BK_Code decimal(4, 0) NULL,
     BK_Kana varchar(20) NULL,
@@ -310,7 +310,7 @@ CREATE TABLE PAIDMEISAI (
     Y_Name varchar(8) NULL,
     KozaNo decimal(8, 0) NULL,
     S_Kubun decimal(1, 0) NULL,
-    S_Code decimal(3, 0) NULL,
+    S_Code decimal(6, 0) NULL,
     G_Code decimal(5, 0) NULL,
     KozaKana varchar(64) NULL,
     KozaName varchar(64) NULL,
@@ -322,7 +322,7 @@ CREATE TABLE PAIDMEISAI (
     Fg_Tourok decimal(1, 0) NULL,
     Fg_Saiso decimal(1, 0) NULL,
     Fg_Torikesi decimal(1, 0) NULL,
-    SndBan decimal(6, 0) NULL,
+    SndBan decimal(8, 0) NULL,
     SndKaisu decimal(3, 0) NULL,
     SndDay datetime NULL,
     TuBan decimal(6, 0) NULL,
@@ -337,15 +337,15 @@ CREATE TABLE PAIDMEISAI (
 GO
 
 CREATE TABLE PAIDSENDHEAD (
-    SndBan decimal(6, 0) NOT NULL,
+    SndBan decimal(8, 0) NOT NULL,
     SndKaisu decimal(3, 0) NOT NULL,
     SndDay datetime NOT NULL,
     TuBan decimal(6, 0) NOT NULL,
-    Ban decimal(6, 0) NOT NULL,
+    Ban decimal(8, 0) NOT NULL,
     BtCode decimal(1, 0) NOT NULL,
     YosiCode decimal(4, 0) NULL,
     FuriKin decimal(12, 0) NULL,
-    FuriKen decimal(5, 0) NULL,
+    FuriKen decimal(9, 0) NULL,
     TorikumiDay datetime NULL,
     Gengo varchar(4) NULL,
     GenYear decimal(4, 0) NULL,
@@ -372,7 +372,7 @@ CREATE TABLE PAIDSENDHEAD (
 GO
 
 CREATE TABLE PAIDSENDMEISAI (
-    SndBan decimal(6, 0) NOT NULL,
+    SndBan decimal(8, 0) NOT NULL,
     SndKaisu decimal(3, 0) NOT NULL,
     TuBan decimal(6, 0) NOT NULL,
     TuGyo decimal(5, 0) NOT NULL,
