@@ -1,9 +1,11 @@
 #!/bin/bash
 # Starts the SQL Server stand-in (database ~/.bankpaider/PaiderNew.sqlite) and the program at its login form,
 # on $DISPLAY or, without one, under Xvfb; under Mono with a Japanese Shift_JIS locale.
+# Printed and faxed pages are written as PNG files to $AR_PRINTER_DIR (default ~/.bankpaider/printer).
 set -e
 cd "$(dirname "$0")"
 export MONO_IOMAP=all LANG=ja_JP.SJIS LC_ALL=ja_JP.SJIS
+export AR_PRINTER_DIR=${AR_PRINTER_DIR:-~/.bankpaider/printer}
 dotnet build src/BankPaider.vbproj -nologo -v q
 mkdir -p ~/.bankpaider
 ./stubs/SqlServer/run --port 14330 --db ~/.bankpaider/PaiderNew.sqlite --schema src/PaiderNew.sql > ~/.bankpaider/sqlserver.log 2>&1 &
