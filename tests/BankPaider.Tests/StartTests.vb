@@ -3,6 +3,7 @@ Public Class StartTests
     Sub New()
         Db.Clear("PAIDPASSWORD")
         Db.Exec("INSERT INTO PAIDPASSWORD (UserID, Password, UserName) VALUES (@p0, @p1, @p2)", 1, "pass", "管理者")
+        If Db.Exec("SELECT COUNT(*) FROM PAIDJISYA") = 0 Then Db.Exec("INSERT INTO PAIDJISYA (RowNo, JName, JKana) VALUES (1, @p0, @p1)", "自社", "ｼﾞｼｬ")
     End Sub
 
     <Fact>
@@ -35,17 +36,17 @@ Public Class StartTests
             Sub(m)
                 Dim menu = CType(m, BankPaider.PaidMenuForm)
                 enabled = menu.btnJisya.Enabled
-                For Each b In {menu.btnGinko, menu.btnSiten, menu.btnKikan, menu.btnYokin, menu.btnJisya, menu.btnPaidFuri, menu.btnTrk, menu.btnYosi}
+                For Each b In {menu.btnGinko, menu.btnSiten, menu.btnKikan, menu.btnYokin, menu.btnJisya, menu.btnFuri, menu.btnTori, menu.btnPaidFuri, menu.btnTrk, menu.btnYosi}
                     b.PerformClick()
                     Assert.True(menu.Visible)
                 Next
                 menu.btnEnd.PerformClick()
-            End Sub), closeIt, closeIt, closeIt, closeIt, closeIt, closeIt, closeIt, closeIt)
+            End Sub), closeIt, closeIt, closeIt, closeIt, closeIt, closeIt, closeIt, closeIt, closeIt, closeIt)
             f.ButtonLogin.PerformClick()
         End Using
         Assert.True(enabled)
-        Assert.Equal({"PaidGinkoForm", "PaidSitenForm", "PaidKikanForm", "PaidYokinForm", "PaidJisyaForm",
-                      "PaidFuriTitleForm", "PaidTrkTitleForm", "PaidYosiTitleForm"}, opened)
+        Assert.Equal({"PaidGinkoForm", "PaidSitenForm", "PaidKikanForm", "PaidYokinForm", "PaidJisyaForm", "PaidFuriForm",
+                      "PaidToriForm", "PaidFuriTitleForm", "PaidTrkTitleForm", "PaidYosiTitleForm"}, opened)
     End Sub
 
     <Fact>
