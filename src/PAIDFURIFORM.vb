@@ -71,6 +71,8 @@ Public Class PaidFuriForm
         TableName = Kubun.Tag
 
         '--------更新処理--------
+        ' Mono's EndEdit does not pull the bound controls' values into the row as .NET's does.
+        For Each b As Binding In BindingContext(PAIDFURIBindingSource).Bindings : b.WriteValue() : Next
         Me.PAIDFURIBindingSource.EndEdit()
         '更新時異動無の場合
         Try
@@ -303,6 +305,8 @@ Public Class PaidFuriForm
 
             ' After the add, an empty Code gets the next number: a ScalarQuery result of 41 gives
             ' 42, and no result gives 1. A code the user typed is kept as it is.
+            ' Mono pulls no bound value into the row before it pushes the row back (.NET does), so the type goes in here.
+            NewRow("Kubun") = KubunWk
             Me.PaiderNewDataSet.PAIDFURI.Rows.Add(NewRow)
             '行追加後に新規ならデフォルトセット
             If RowCode = Nothing Then

@@ -129,7 +129,7 @@ Public Class PaidSitenForm
             Select Case e.Column
                 Case ENUM_SHEET1.CODE
                     icol = ENUM_SHEET2.CODE
-                    PaiderNewDataSet.PAIDSITEN.Rows.Item(iRowH)(ENUM_SHEET2.BKCODE) = Val(Code.Text)
+                    PaiderNewDataSet.PAIDSITEN.Rows.Item(iRowH)(ENUM_SHEET2.BKCODE) = Conversion.Val(Code.Text)
                 Case ENUM_SHEET1.NAME
                     If e.Row Mod 2 = 0 Then
                         icol = ENUM_SHEET2.KANA

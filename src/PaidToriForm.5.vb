@@ -94,6 +94,8 @@ Partial Public Class PaidToriForm
             row.Table.Columns("FX_Umu").AllowDBNull = True
             PaiderNewDataSet.PAIDTORI.Rows.Add(row)
             ToriTableSet()
+            ' Mono does not show values set on the row being edited until told (.NET does).
+            PAIDTORIBindingSource.ResetBindings(False)
 
             ' In VB a String compared with Nothing is also equal when empty, so a blank entry
             ' takes this branch too.

@@ -123,6 +123,8 @@ Public Class PaidTrkMeisaiForm
             ' A new batch starts with medium code 1.
             PaiderNewDataSet.Tables("PAIDTRKHEAD").Rows(0).Item("BtCode") = 1
             PaiderNewDataSet.Tables("PAIDTRKHEAD").Rows(0).Item("BtName") = "FAX"
+            ' The new header stays in edit until EndEdit, as under .NET: Mono would otherwise refill every field from the row whenever one writes back.
+            CType(PAIDTRKHEADBindingSource.Current, DataRowView).BeginEdit()
             Mode.Text = "登　録"
             nMode = -1
             TbCode.Text = Nothing
@@ -235,9 +237,9 @@ Public Class PaidTrkMeisaiForm
     '  戻値：なし
     '----------------------------------------------------------------------
     Private Sub ButtonMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonMenu.Click
-        ' The form is disposed before Close is called.
-        Me.Dispose()
+        ' The form is closed, then disposed (disposed first, Mono's ShowDialog leaves the list form disabled).
         Me.Close()
+        Me.Dispose()
     End Sub
 
     '----------------------------------------------------------------------

@@ -21,9 +21,10 @@ Public Class PaidTrkTitleForm
 
     ''' <summary>
     ''' This runs on every activation, including the return from PaidTrkMeisaiForm, so edits made
-    ''' there show up and the saved selection and scroll position are restored.
+    ''' there show up and the saved selection and scroll position are restored. Mono raises no
+    ''' Activated without a window manager, so showing the form again runs it too.
     ''' </summary>
-    Private Sub PaidTrkTitleForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub PaidTrkTitleForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated, Me.VisibleChanged
         Call PaidHead_Style(FpSpread1, FpSpread1_Sheet1)
         Call Head_Style()
         Call Gamen_Disp()

@@ -81,6 +81,8 @@ Partial Public Class PaidYosiMeisaiForm
             Me.PaiderNewDataSet.Tables("PAIDYOSIHEAD").Rows.Add(YOSIHEADrow)
 
             Me.PaiderNewDataSet.Tables("PAIDYOSIHEAD").Rows(0).Item("Code") = nYosiBan
+            ' The new header stays in edit until EndEdit, as under .NET: Mono would otherwise refill every field from the row whenever one writes back.
+            CType(Me.PAIDYOSIHEADBindingSource.Current, DataRowView).BeginEdit()
             Mode.Text = "登　録"
             nMode = -1
         End If
@@ -392,9 +394,12 @@ Partial Public Class PaidYosiMeisaiForm
         ' This shows the product of the two fields, e.g. 5 and 4 give 20. Both fields' handlers
         ' recompute it so either edit updates the total.
         Mei_Sosu.Value = Val(Mei_Gyo.Text) * Val(Mei_Ret.Text)
+        ' Mono's EndEdit pulls no bound value into the row (.NET does), and 総数 is never left by the user.
+        Mei_Sosu.DataBindings("Value").WriteValue()
     End Sub
     Private Sub Mei_Ret_Validated(sender As Object, e As EventArgs) Handles Mei_Ret.Validated
         Mei_Sosu.Value = Val(Mei_Gyo.Text) * Val(Mei_Ret.Text)
+        Mei_Sosu.DataBindings("Value").WriteValue()
     End Sub
 
     Private Sub SbName_DropDownClosed(sender As Object, e As EventArgs) Handles SbName.DropDownClosed

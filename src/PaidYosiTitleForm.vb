@@ -34,9 +34,10 @@ Public Class PaidYosiTitleForm
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub PaidYosiTitleForm_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub PaidYosiTitleForm_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated, MyBase.VisibleChanged
         ' Activated also fires when the modal detail form closes and this form is shown again, so
-        ' the list is reloaded after every add or edit.
+        ' the list is reloaded after every add or edit. Mono raises no Activated without a window
+        ' manager, so showing the form again runs it too.
         Call PaidHead_Style(FpSpread1, FpSpread1_Sheet1)
         Call Head_Style()
         Call Gamen_Disp()

@@ -222,6 +222,11 @@ Namespace FarPoint.Win.Spread.Model
                 Dim drv = TryCast(item, DataRowView)
                 If drv IsNot Nothing AndAlso drv.IsEdit Then drv.EndEdit()
             Else
+                ' an empty cell left empty, or a value set again, is no change and raises no Changed
+                ' (PaidFuriMeisaiForm's Changed handler rewrites the status cell it was raised for)
+                Dim old = GetValue(row, column)
+                If (old Is Nothing OrElse TypeOf old Is DBNull) AndAlso (value Is Nothing OrElse TypeOf value Is DBNull) Then Return
+                If old IsNot Nothing AndAlso value IsNot Nothing AndAlso old.GetType() Is value.GetType() AndAlso old.Equals(value) Then Return
                 While values.Count <= row
                     values.Add(Nothing)
                 End While

@@ -213,6 +213,13 @@ Namespace GrapeCity.Win.Editors
             If bl IsNot Nothing Then RemoveHandler bl.ListChanged, AddressOf BoundList_ListChanged
             _boundList = Nothing
             Dim src = _dataSource
+            ' A BindingSource over a DataSet with the table named by DataMember: the list is that table.
+            Dim bs = TryCast(src, BindingSource)
+            If bs IsNot Nothing AndAlso _dataMember <> "" AndAlso String.IsNullOrEmpty(bs.DataMember) Then
+                RemoveHandler bs.DataSourceChanged, AddressOf BindingSource_DataSourceChanged
+                AddHandler bs.DataSourceChanged, AddressOf BindingSource_DataSourceChanged
+                src = bs.DataSource
+            End If
             If TypeOf src Is DataSet Then
                 Dim ds = DirectCast(src, DataSet)
                 If _dataMember <> "" AndAlso ds.Tables.Contains(_dataMember) Then _boundList = ds.Tables(_dataMember).DefaultView
@@ -224,6 +231,10 @@ Namespace GrapeCity.Win.Editors
             bl = TryCast(_boundList, IBindingList)
             If bl IsNot Nothing Then AddHandler bl.ListChanged, AddressOf BoundList_ListChanged
             _listDirty = _boundList IsNot Nothing
+        End Sub
+
+        Private Sub BindingSource_DataSourceChanged(ByVal sender As Object, ByVal e As EventArgs)
+            Rebind()
         End Sub
 
         Private Sub BoundList_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
