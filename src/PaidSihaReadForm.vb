@@ -332,7 +332,7 @@ Public Class PaidSihaReadForm
                 End With
 
                 With PaiderDS.PAIDFURI
-                    drMeisai.Item("BL_Code") = PaiderDS.PAIDFURI.Rows(0).Item("Code")
+                    drMeisai.Item("BL_Code") = PaiderDS.PAIDFURI.Rows(0).Item("BL_Code")
 
                     drMeisai.Item("BL_Kana") = sShitenKana
                     drMeisai.Item("BL_Name") = sShitenName

@@ -66,9 +66,11 @@ Public Class TransferJobTests
         spread.ActiveSheet.SetActiveCell(row, col)
         t.GetMethod("BeginEdit", flags).Invoke(spread, {Nothing, False})
         Dim ed = t.GetField("editor", flags).GetValue(spread)
+        If ed Is Nothing Then Return ' a check box toggles at once
         Dim combo = TryCast(ed, FarPoint.Win.FpCombo)
         If combo IsNot Nothing Then
             combo.SelectedIndex = combo.FindStringExact(text)
+            If combo.SelectedIndex < 0 Then combo.Text = text   ' typed, not picked
             t.GetMethod("OnComboClosed", flags).Invoke(spread, {combo, EventArgs.Empty})
         Else
             CType(ed, Control).Text = text
@@ -133,7 +135,9 @@ Public Class TransferJobTests
                 Dim t = CType(f, PaidFuriTitleForm)
                 t.cmdNew.PerformClick()
                 lists.Add(Listed(t))
+                t.Enabled = True    ' Mono leaves the list disabled after the detail dialog (see the report)
                 RaiseGrid(t.FpSpread1, "CellDoubleClick", New FarPoint.Win.Spread.CellClickEventArgs(0, 0))
+                t.Enabled = True
                 ' The list by 振込年月日: a later request shows only in its own range.
                 Db.Exec("INSERT INTO PAIDHEAD (Kubn, Ban, IraiDay, PayDay, SbCode, BtCode, ToCode, TbCode) VALUES (1, 2, @p0, @p1, 1, 1, 1, 1)", #1/5/2027#, #1/20/2027#)
                 t.PayDay_Start.Value = #1/1/2027#
@@ -171,4 +175,296 @@ Public Class TransferJobTests
         Assert.Equal("105,735", Meisai("KjFurKin"))
         Assert.Equal("4895,49265", Meisai("FuriKin"))
     End Sub
+    ' A FAX slip layout for the account: sheet number and total at the top, five lines a sheet.
+    Shared Sub FaxLayout(Optional ByVal perSheet As Integer = 5)
+        Db.Exec("INSERT INTO PAIDYOSIHEAD (Code, TbCode, SbCode, SbName, BtCode, BtName, ToCode, ToName, YosiName, Mei_Gyo, Mei_Ret, Mei_Sosu, " &
+                "Mh_TatKan, Mh_YokKan, Mh_Colps, YosiSize, SndTaniKbn, SndGyoKbn) VALUES (1, 1, 1, '普通', 1, 'FAX', 1, '都度', 'FAX用紙', @p0, 1, @p0, 10, 0, 0, 1, 1, 0)", perSheet)
+        Dim items = {({1, 1, 2030, 10, 150}), ({2, 1, 2110, 10, 100}), ({3, 2, 3090, 40, 20}), ({4, 2, 3100, 40, 120})}
+        For Each it In items
+            Db.Exec("INSERT INTO PAIDYOSIMEISAI (Code, Gyo, YosiLayoutKbn, I_Code, Cl_Colps, Ws_Top, Ws_Left, Ws_Height, Ws_Width, Rp_Kaisu, Rp_Kan, " &
+                    "Fn_Name, Fn_Size, Allign, PageKubn, WakuKbn, VertAllign) VALUES (1, @p0, @p1, @p2, 0, @p3, @p4, 6, 50, 1, 0, 'ＭＳ ゴシック', 10, 1, 1, 2, 1)",
+                    it(0), it(1), it(2), it(3), it(4))
+        Next
+    End Sub
+
+    ' The list's 新規登録, then back to the menu.
+    Shared ReadOnly NewFromList As New Action(Of Form)(
+        Sub(f)
+            Dim t = CType(f, PaidFuriTitleForm)
+            t.cmdNew.PerformClick()
+            t.Enabled = True    ' Mono leaves the list disabled after the detail dialog (see the report)
+            t.ButtonMenu.PerformClick()
+        End Sub)
+
+    ' Waits for PaidFaxARForm's report, sends it and closes.
+    Shared Sub SendFax(ByVal f As Form)
+        Dim fx = CType(f, PaidFaxARForm)
+        Dim until = Now.AddSeconds(20)
+        While Not fx.ButtonEnd.Enabled AndAlso Now < until
+            Application.DoEvents()
+        End While
+        fx.ButtonSend.PerformClick()
+        fx.ButtonEnd.PerformClick()
+    End Sub
+
+    <Fact>
+    Sub ARequestIsSentByFaxAndSentAgain()
+        Dim sent As New List(Of String)
+        FaxLayout()
+        For Each png In IO.Directory.GetFiles(PrinterDir)
+            IO.File.Delete(png)
+        Next
+        Using d As New Dialogs(NewFromList, New Action(Of Form)(
+            Sub(f)
+                Dim m = CType(f, PaidFuriMeisaiForm)
+                NewHeader(m, "FAX")
+                ThreeLines(m)
+                m.ButtonKosin.PerformClick()
+                m.ButtonFaxSend.PerformClick()
+                sent.Add(Meisai("S_State") & "/" & Meisai("SndKaisu") & "/" & Meisai("TuBan") & "/" & Meisai("TuGyo"))
+                Assert.Equal(1, IO.Directory.GetFiles(PrinterDir).Length)
+                ' 再送 for the first line.
+                Cell(m.FpSpread1, 0, 12, Nothing)
+                m.ButtonSaiso.PerformClick()
+                m.ButtonMenu.PerformClick()
+            End Sub), New Action(Of Form)(AddressOf SendFax), New Action(Of Form)(AddressOf SendFax))
+            Instance(Of PaidFuriTitleForm)().ShowDialog()
+        End Using
+        Assert.Equal({"1,1,1/1,1,1/1,1,1/1,2,3"}, sent)
+        Instance(Of PaidFaxARForm)().Dispose()   ' 再送 leaves the program's instance closed, not disposed; the next test's Dialogs needs a new one
+        Assert.Equal("2,2,2", Meisai("SndKaisu"))   ' the whole sheet of the ticked line goes again
+        Assert.Equal(2, IO.Directory.GetFiles(PrinterDir).Length)
+    End Sub
+
+    <Fact>
+    Sub ARequestIsTakenToTheBankAsAZenginFile()
+        Dim message As String = Nothing
+        Dim file = IO.Path.Combine(FdFolder, "FURIKOMI.DAT")
+        IO.Directory.CreateDirectory(FdFolder)
+        IO.File.Delete(file)
+        Using d As New Dialogs(NewFromList, New Action(Of Form)(
+            Sub(f)
+                Dim m = CType(f, PaidFuriMeisaiForm)
+                NewHeader(m, "FD")
+                ThreeLines(m)
+                m.ButtonKosin.PerformClick()
+                m.ButtonFaxSend.PerformClick()
+                message = m.LblMes.Text
+                m.ButtonMenu.PerformClick()
+            End Sub), New Action(Of Form)(Sub(f) f.AcceptButton.PerformClick()))
+            Instance(Of PaidFuriTitleForm)().ShowDialog()
+        End Using
+        Assert.EndsWith("件中 3件  73,845円を出力しました。", message)
+        Dim sjis = Text.Encoding.GetEncoding(932)
+        Dim records = sjis.GetString(IO.File.ReadAllBytes(file)).Split({vbCrLf}, StringSplitOptions.None)
+        Assert.Equal({120, 120, 120, 120, 120, 120}, records.Take(6).Select(Function(r) sjis.GetByteCount(r)))
+        ' Header: kind 21, company code, name, date, own bank and branch (the account itself: see the report).
+        Assert.StartsWith("1210" & "0000012345" & "ｼﾞｼﾔ".PadRight(40) & "1210" & "0001" & "ﾐｽﾞﾎ".PadRight(15) & "100" & "ﾎﾝﾃﾝ".PadRight(15), records(0))
+        Assert.Equal("2" & "0005" & "ﾐﾂﾋﾞｼ".PadRight(15) & "300" & "ｼﾝｼﾞﾕｸ".PadRight(15) & Space(4) & "1" & "3333333" & "ｳｴﾉ".PadRight(30) &
+                     "0000049265" & Space(30), records(3))
+        Assert.Equal("8000003000000073845", records(4).TrimEnd())
+        Assert.Equal("9", records(5).TrimEnd())
+        Assert.Equal(Chr(26), records(6))
+        Assert.Equal("1,1,1", Meisai("S_State"))
+    End Sub
+
+    <Fact>
+    Sub OneSheetIsApprovedAnotherWithdrawnAndTheApprovedLinesArePaid()
+        Dim sent As String = Nothing
+        FaxLayout(2)
+        Using d As New Dialogs(NewFromList, New Action(Of Form)(
+            Sub(f)
+                Dim m = CType(f, PaidFuriMeisaiForm)
+                NewHeader(m, "FAX")
+                ThreeLines(m)
+                m.ButtonKosin.PerformClick()
+                m.ButtonFaxSend.PerformClick()
+                sent = Meisai("SndBan") & "/" & Meisai("TuBan") & "/" & Meisai("TuGyo")
+                m.ButtonSyonin.PerformClick()
+                m.ButtonSKosin.PerformClick()
+                If Not m.IsDisposed Then m.ButtonMenu.PerformClick()
+            End Sub), New Action(Of Form)(AddressOf SendFax), New Action(Of Form)(
+            Sub(f)
+                Dim s = CType(f, PaidSyouninForm)
+                Assert.Equal(2, s.FpSpread1_Sheet1.RowCount)
+                Cell(s.FpSpread1, 0, 6, "K-0001")
+                Cell(s.FpSpread1, 0, 7, Nothing)
+                Cell(s.FpSpread1, 1, 8, Nothing)
+                s.ButtonKosin.PerformClick()
+                s.ButtonMenu.PerformClick()
+            End Sub))
+            Instance(Of PaidFuriTitleForm)().ShowDialog()
+        End Using
+        ' Two lines a sheet: sheets 1 and 2 of send 1.
+        Assert.Equal("1,1,1/1,1,2/1,2,1", sent)
+        Assert.Equal("5000,20000", Meisai("SihaKin", "Kubn = 2"))
+        Assert.Equal("9,9", Meisai("S_State", "Kubn = 2"))
+        Assert.Equal("50000", Meisai("SihaKin", "Kubn = 1"))
+        Assert.Equal("", Meisai("S_State", "Kubn = 1"))   ' withdrawn: back to unsent
+    End Sub
+
+    <Fact>
+    Sub TheRequestIsPrintedWithItsLinesAndTotals()
+        For Each png In IO.Directory.GetFiles(PrinterDir)
+            IO.File.Delete(png)
+        Next
+        Dim shown As String = Nothing, printed As String = Nothing
+        Using d As New Dialogs(NewFromList, New Action(Of Form)(
+            Sub(f)
+                Dim m = CType(f, PaidFuriMeisaiForm)
+                NewHeader(m, "FAX")
+                ThreeLines(m)
+                m.ButtonKosin.PerformClick()
+                m.ButtonPrint.PerformClick()
+                m.ButtonMenu.PerformClick()
+            End Sub), New Action(Of Form)(
+            Sub(f)
+                Dim p = CType(f, PaidPrintARForm)
+                Dim until = Now.AddSeconds(20)
+                While Not p.ButtonPrint.Enabled AndAlso Now < until
+                    Application.DoEvents()
+                End While
+                shown = p.LblMes.Text
+                p.ButtonPrint.PerformClick()
+                printed = p.LblMes.Text
+                p.ButtonEnd.PerformClick()
+            End Sub))
+            Instance(Of PaidFuriTitleForm)().ShowDialog()
+        End Using
+        Assert.Equal("1頁を作成しました。印刷ボタンで印刷して下さい。", shown)
+        Assert.StartsWith("1頁を印刷しました。", printed)
+        Assert.Single(IO.Directory.GetFiles(PrinterDir, "PaidPrintReport*"))
+    End Sub
+
+    <Fact>
+    Sub TheFormsRefuseASendWithoutLayoutAndAHandTypedBankOnAnFdRequest()
+        Dim fdMessage As String = Nothing
+        Using d As New Dialogs(NewFromList, New Action(Of Form)(
+            Sub(f)
+                Dim m = CType(f, PaidFuriMeisaiForm)
+                NewHeader(m, "FAX")
+                ThreeLines(m)
+                m.ButtonKosin.PerformClick()
+                m.ButtonFaxSend.PerformClick()
+                m.ButtonMenu.PerformClick()
+            End Sub))
+            Instance(Of PaidFuriTitleForm)().ShowDialog()
+            Assert.Contains("用紙が未設定のため処理できません", d.Messages)
+        End Using
+        Assert.Equal("", Meisai("S_State"))
+        Using d As New Dialogs(NewFromList, New Action(Of Form)(
+            Sub(f)
+                Dim m = CType(f, PaidFuriMeisaiForm)
+                NewHeader(m, "FD")
+                ThreeLines(m)
+                Cell(m.FpSpread1, 2, 0, "ﾃｳﾁ")
+                fdMessage = m.LblMes.Text
+                m.ButtonMenu.PerformClick()
+            End Sub))
+            Instance(Of PaidFuriTitleForm)().ShowDialog()
+        End Using
+        Assert.Equal("FD振込の場合は銀行、支店の手打ちは許可されていません。", fdMessage)
+    End Sub
+
+    <Fact>
+    Sub APaidRequestsLinesAreCopiedIntoANewOne()
+        Db.Exec("INSERT INTO PAIDHEAD (Kubn, Ban, IraiDay, PayDay, SbCode, BtCode, ToCode, TbCode) VALUES (2, 7, @p0, @p0, 1, 1, 1, 1)", #11/1/2026#)
+        For Each l In {({1, 1, 1, 100, 1111111, 8000}), ({2, 3, 5, 300, 3333333, 40000})}
+            Db.Exec("INSERT INTO PAIDMEISAI (Kubn, Ban, Gyo, BK_Code, BK_Kana, BK_Name, BL_Code, Y_Code, KozaNo, S_Kubun, S_Code, KozaKana, KozaName, SihaKin, S_State) " &
+                    "VALUES (2, 7, @p0, @p1, 'ｷﾞﾝｺｳ', '銀行', @p2, 1, @p3, 1, @p4, 'ｶﾅ', '名', @p5, 9)", l(0), l(2), l(3), l(4), l(1), l(5))
+        Next
+        Dim ryuyo As Boolean
+        Using d As New Dialogs(NewFromList, New Action(Of Form)(
+            Sub(f)
+                Dim m = CType(f, PaidFuriMeisaiForm)
+                NewHeader(m, "FAX")
+                ryuyo = m.ButtonRyuyo.Enabled
+                m.ButtonRyuyo.PerformClick()
+                m.ButtonKosin.PerformClick()
+                m.ButtonMenu.PerformClick()
+            End Sub), New Action(Of Form)(
+            Sub(f)
+                Dim r = CType(f, PaidSihaReadForm)
+                Assert.Equal(1, r.FpSpread1_Sheet1.RowCount)
+                RaiseGrid(r.FpSpread1, "CellDoubleClick", New FarPoint.Win.Spread.CellClickEventArgs(0, 0))
+            End Sub))
+            Instance(Of PaidFuriTitleForm)().ShowDialog()
+        End Using
+        Assert.True(ryuyo)
+        ' Payees and accounts are copied; amounts and send data are left for the new request.
+        Assert.Equal("1,3", Meisai("S_Code", "Kubn = 1"))
+        Assert.Equal("1,5", Meisai("BK_Code", "Kubn = 1"))
+        Assert.Equal("", Meisai("SihaKin", "Kubn = 1"))
+    End Sub
+
+    <Fact>
+    Sub ARequestOfKind登録TakesItsLinesFromTheRegisteredTransfer()
+        Db.Clear("PAIDTRKHEAD", "PAIDTRKMEISAI")
+        Db.Exec("INSERT INTO PAIDTRKHEAD (Code, TbCode, SbCode, BtCode) VALUES (1, 1, 1, 1)")
+        Db.Exec("INSERT INTO PAIDTRKMEISAI (Code, Gyo, G_Code, F_Kubun, F_Code) VALUES (1, 1, 10, 1, 2), (1, 2, 20, 1, 3)")
+        Using d As New Dialogs(NewFromList, New Action(Of Form)(
+            Sub(f)
+                Dim m = CType(f, PaidFuriMeisaiForm)
+                m.TbCode.Text = "1"
+                m.TbCode.Modified = True
+                Leave(m.TbCode)
+                m.PayDay.Value = #12/10/2026#
+                Leave(m.PayDay)
+                Pick(m.SbName, "普通")
+                Pick(m.BtName, "FAX")
+                Pick(m.ToName, "登録")
+                m.ButtonHead.PerformClick()
+                m.ButtonMenu.PerformClick()
+            End Sub))
+            Instance(Of PaidFuriTitleForm)().ShowDialog()
+        End Using
+        Assert.Equal("2,3", Meisai("S_Code"))
+        Assert.Equal("10,20", Meisai("G_Code"))
+        Assert.Equal("1,5", Meisai("BK_Code"))
+        Assert.Equal("200,300", Meisai("BL_Code"))
+        Assert.Equal("2222222,3333333", Meisai("KozaNo"))
+    End Sub
+
+    <Fact>
+    Sub SheetsOverTheDailyLimitAreLeftForAnotherDay()
+        Db.Exec("UPDATE PAIDTORI SET FX_TubanMax = 1")
+        FaxLayout(2)
+        Dim message As String = Nothing
+        Using d As New Dialogs(NewFromList, New Action(Of Form)(
+            Sub(f)
+                Dim m = CType(f, PaidFuriMeisaiForm)
+                NewHeader(m, "FAX")
+                ThreeLines(m)
+                m.ButtonKosin.PerformClick()
+                m.ButtonFaxSend.PerformClick()
+                message = m.LblMes.Text
+                m.ButtonMenu.PerformClick()
+            End Sub), New Action(Of Form)(AddressOf SendFax))
+            Instance(Of PaidFuriTitleForm)().ShowDialog()
+        End Using
+        ' One sheet a day: its two lines go, the third waits.
+        Assert.Equal("1,1", Meisai("S_State"))
+        Assert.Equal("1,2", Meisai("TuGyo"))
+        Assert.Equal("通番が一日当たり最大通番件数を超えています。今回送信出来なかったデータは後日送信して下さい。", message)
+    End Sub
+
+    <Fact>
+    Sub APayeesOwnDeductionRuleComesBeforeTheFeeBands()
+        Db.Exec("UPDATE PAIDFURI SET KojyoKbn = 1 WHERE Code = 1")          ' 実費: nothing deducted
+        Db.Exec("UPDATE PAIDFURI SET KojyoKbn = 3, KojyoKin = 300 WHERE Code = 2")   ' a fixed fee
+        Using d As New Dialogs(NewFromList, New Action(Of Form)(
+            Sub(f)
+                Dim m = CType(f, PaidFuriMeisaiForm)
+                NewHeader(m, "FAX")
+                ThreeLines(m)
+                m.ButtonKosin.PerformClick()
+                m.ButtonMenu.PerformClick()
+            End Sub))
+            Instance(Of PaidFuriTitleForm)().ShowDialog()
+        End Using
+        Assert.Equal("300,735", Meisai("KjFurKin"))
+        Assert.Equal("5000,19700,49265", Meisai("FuriKin"))
+    End Sub
+
+    Shared ReadOnly PrinterDir As String = If(Environment.GetEnvironmentVariable("AR_PRINTER_DIR"), "/tmp/ActiveReportsPrinter")
 End Class
