@@ -16,6 +16,7 @@ Namespace GrapeCity.Win.Editors
         Private _dirty As Boolean       ' typed text not yet read into Value
         Private _editing As Boolean     ' between Enter and Leave
         Private _modified As Boolean
+        Private _filling As Boolean     ' a binding is setting Value or Text from the data source
         Private _alignment As System.Drawing.ContentAlignment = System.Drawing.ContentAlignment.MiddleRight
         Private ReadOnly _fields As New NumberFieldCollection()
         Private ReadOnly _displayFields As New NumberDisplayFieldCollection()
@@ -33,6 +34,7 @@ Namespace GrapeCity.Win.Editors
             AddHandler DataBindings.CollectionChanged,
                 Sub(sender As Object, e As CollectionChangeEventArgs)
                     Dim b = TryCast(e.Element, Binding)
+                    If e.Action = CollectionChangeAction.Add AndAlso b IsNot Nothing Then AddHandler b.Format, Sub(s As Object, ce As ConvertEventArgs) _filling = True
                     If e.Action <> CollectionChangeAction.Add OrElse b Is Nothing OrElse b.PropertyName <> "Text" Then Return
                     AddHandler b.Parse, Sub(s As Object, ce As ConvertEventArgs)
                                             If "".Equals(ce.Value) AndAlso ce.DesiredType IsNot GetType(String) Then ce.Value = DBNull.Value
@@ -126,6 +128,12 @@ Namespace GrapeCity.Win.Editors
             _value = v
             ShowText()
             If changed Then OnValueChanged(EventArgs.Empty)
+            If _filling Then
+                _filling = False
+            ElseIf changed Then
+                WriteBack(Me, "Value")
+                WriteBack(Me, "Text")
+            End If
         End Sub
 
         Private Sub ShowText()

@@ -9,12 +9,24 @@ Namespace GrapeCity.Win.Editors
         Implements ISupportInitialize, IShortcutTarget
 
         Private _settingText As Boolean
+        Private _filling As Boolean     ' the binding is setting Text from the data source
         Private _modified As Boolean
         Private _alignment As System.Drawing.ContentAlignment = System.Drawing.ContentAlignment.MiddleLeft
         Private ReadOnly _sideButtons As SideButtonCollection
 
         Public Sub New()
             _sideButtons = New SideButtonCollection(Me)
+            ' An empty box bound by Text to a number column reads back as DBNull, as on .NET; Mono's
+            ' Binding fails on "" and cancels the Validating that Mono's Form.Close runs for every control.
+            AddHandler DataBindings.CollectionChanged,
+                Sub(sender As Object, e As CollectionChangeEventArgs)
+                    Dim b = TryCast(e.Element, Binding)
+                    If e.Action = CollectionChangeAction.Add AndAlso b IsNot Nothing Then AddHandler b.Format, Sub(s As Object, ce As ConvertEventArgs) _filling = True
+                    If e.Action <> CollectionChangeAction.Add OrElse b Is Nothing OrElse b.PropertyName <> "Text" Then Return
+                    AddHandler b.Parse, Sub(s As Object, ce As ConvertEventArgs)
+                                            If "".Equals(ce.Value) AndAlso ce.DesiredType IsNot GetType(String) Then ce.Value = DBNull.Value
+                                        End Sub
+                End Sub
         End Sub
 
         Public Sub New(ByVal container As IContainer)
@@ -28,6 +40,7 @@ Namespace GrapeCity.Win.Editors
                 Return MyBase.Text
             End Get
             Set(ByVal value As String)
+                Dim changed = value <> MyBase.Text
                 _settingText = True
                 Try
                     MyBase.Text = value
@@ -35,6 +48,28 @@ Namespace GrapeCity.Win.Editors
                     _settingText = False
                 End Try
                 _modified = False
+                If _filling Then
+                    _filling = False
+                ElseIf changed Then
+                    WriteBack(Me, "Text")
+                End If
+            End Set
+        End Property
+
+        ' Tag set by code is written back to its binding as Text is (the designers bind codes to Tag).
+        <Bindable(True)>
+        Public Shadows Property Tag() As Object
+            Get
+                Return MyBase.Tag
+            End Get
+            Set(ByVal value As Object)
+                Dim changed = Not Equals(value, MyBase.Tag)
+                MyBase.Tag = value
+                If _filling Then
+                    _filling = False
+                ElseIf changed Then
+                    WriteBack(Me, "Tag")
+                End If
             End Set
         End Property
 

@@ -77,6 +77,22 @@ Namespace GrapeCity.Win.Editors
 
         Private ReadOnly NullMarker As New Object()
 
+        ' Mono's EndCurrentEdit does not first pull every control's value into the data source as .NET's
+        ' does, so a bound property set by code is written back at once (not from inside another write-back,
+        ' whose refill of the row's fields would loop).
+        Private _writing As Boolean
+        Friend Sub WriteBack(ByVal c As Control, ByVal prop As String)
+            If _writing Then Return
+            _writing = True
+            Try
+                For Each b As Binding In c.DataBindings
+                    If b.PropertyName = prop AndAlso b.IsBinding Then b.WriteValue()
+                Next
+            Finally
+                _writing = False
+            End Try
+        End Sub
+
     End Module
 
     ' What a GcShortcut key does to the control it is set for.

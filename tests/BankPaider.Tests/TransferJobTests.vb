@@ -135,9 +135,7 @@ Public Class TransferJobTests
                 Dim t = CType(f, PaidFuriTitleForm)
                 t.cmdNew.PerformClick()
                 lists.Add(Listed(t))
-                t.Enabled = True    ' Mono leaves the list disabled after the detail dialog (see the report)
                 RaiseGrid(t.FpSpread1, "CellDoubleClick", New FarPoint.Win.Spread.CellClickEventArgs(0, 0))
-                t.Enabled = True
                 ' The list by 振込年月日: a later request shows only in its own range.
                 Db.Exec("INSERT INTO PAIDHEAD (Kubn, Ban, IraiDay, PayDay, SbCode, BtCode, ToCode, TbCode) VALUES (1, 2, @p0, @p1, 1, 1, 1, 1)", #1/5/2027#, #1/20/2027#)
                 t.PayDay_Start.Value = #1/1/2027#
@@ -192,7 +190,6 @@ Public Class TransferJobTests
         Sub(f)
             Dim t = CType(f, PaidFuriTitleForm)
             t.cmdNew.PerformClick()
-            t.Enabled = True    ' Mono leaves the list disabled after the detail dialog (see the report)
             t.ButtonMenu.PerformClick()
         End Sub)
 
@@ -258,8 +255,8 @@ Public Class TransferJobTests
         Dim sjis = Text.Encoding.GetEncoding(932)
         Dim records = sjis.GetString(IO.File.ReadAllBytes(file)).Split({vbCrLf}, StringSplitOptions.None)
         Assert.Equal({120, 120, 120, 120, 120, 120}, records.Take(6).Select(Function(r) sjis.GetByteCount(r)))
-        ' Header: kind 21, company code, name, date, own bank and branch (the account itself: see the report).
-        Assert.StartsWith("1210" & "0000012345" & "ｼﾞｼﾔ".PadRight(40) & "1210" & "0001" & "ﾐｽﾞﾎ".PadRight(15) & "100" & "ﾎﾝﾃﾝ".PadRight(15), records(0))
+        ' Header: kind 21, company code, name, date, own bank, branch and account.
+        Assert.StartsWith("1210" & "0000012345" & "ｼﾞｼﾔ".PadRight(40) & "1210" & "0001" & "ﾐｽﾞﾎ".PadRight(15) & "100" & "ﾎﾝﾃﾝ".PadRight(15) & "1" & "7654321", records(0))
         Assert.Equal("2" & "0005" & "ﾐﾂﾋﾞｼ".PadRight(15) & "300" & "ｼﾝｼﾞﾕｸ".PadRight(15) & Space(4) & "1" & "3333333" & "ｳｴﾉ".PadRight(30) &
                      "0000049265" & Space(30), records(3))
         Assert.Equal("8000003000000073845", records(4).TrimEnd())
