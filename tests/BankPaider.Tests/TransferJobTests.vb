@@ -173,6 +173,29 @@ Public Class TransferJobTests
         Assert.Equal("105,735", Meisai("KjFurKin"))
         Assert.Equal("4895,49265", Meisai("FuriKin"))
     End Sub
+    <Fact>
+    Sub ARequestTakenToTheBankIsDeletedWithItsSendRecordsAfterTheWarning()
+        Db.Exec("INSERT INTO PAIDHEAD (Kubn, Ban, IraiDay, PayDay, SbCode, BtCode, ToCode, TbCode) VALUES (1, 1, @p0, @p0, 1, 2, 1, 1)", #12/10/2026#)
+        Db.Exec("INSERT INTO PAIDMEISAI (Kubn, Ban, Gyo, S_State, SndBan, SndKaisu, TuBan, TuGyo) VALUES (1, 1, 1, 1, 5, 1, 1, 1)")
+        Db.Exec("INSERT INTO PAIDSENDHEAD (SndBan, SndKaisu, SndDay, TuBan, Ban, BtCode) VALUES (5, 1, @p0, 1, 1, 2)", #12/10/2026#)
+        Db.Exec("INSERT INTO PAIDSENDMEISAI (SndBan, SndKaisu, TuBan, TuGyo) VALUES (5, 1, 1, 1)")
+        Using d As New Dialogs(New Action(Of Form)(
+            Sub(f)
+                Dim t = CType(f, PaidFuriTitleForm)
+                t.PayDay_Start.Value = #12/1/2026#
+                t.PayDay_End.Value = #12/31/2026#
+                t.cmdSerch.PerformClick()
+                t.FpSpread1_Sheet1.AddSelection(0, 0, 1, 1)
+                RaiseGrid(t.FpSpread1, "SelectionChanged", New FarPoint.Win.Spread.SelectionChangedEventArgs(t.FpSpread1))
+                t.ButtonDelete.PerformClick()
+                t.ButtonMenu.PerformClick()
+            End Sub), DialogResult.OK, DialogResult.OK)
+            Instance(Of PaidFuriTitleForm)().ShowDialog()
+            Assert.Equal({"削除しますか？", "削除対象のデータは既に持込処理されています。削除しますか?"}, d.Messages)
+        End Using
+        Assert.Equal(0, CInt(Db.Exec("SELECT (SELECT COUNT(*) FROM PAIDHEAD) + (SELECT COUNT(*) FROM PAIDMEISAI) + (SELECT COUNT(*) FROM PAIDSENDHEAD) + (SELECT COUNT(*) FROM PAIDSENDMEISAI)")))
+    End Sub
+
     ' A FAX slip layout for the account: sheet number and total at the top, five lines a sheet.
     Shared Sub FaxLayout(Optional ByVal perSheet As Integer = 5)
         Db.Exec("INSERT INTO PAIDYOSIHEAD (Code, TbCode, SbCode, SbName, BtCode, BtName, ToCode, ToName, YosiName, Mei_Gyo, Mei_Ret, Mei_Sosu, " &
