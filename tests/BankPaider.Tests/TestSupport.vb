@@ -37,7 +37,8 @@ Class Dialogs
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly answers As New Queue(Of Object)
     Private ReadOnly handled As New HashSet(Of Form)
-    Private ReadOnly seen As New HashSet(Of Form)       ' a dialog is answered from the tick after its load
+    ' A dialog is answered once it has been up a while: its load may pump messages (DoEvents) before its modal loop runs.
+    Private ReadOnly seen As New Dictionary(Of Form, Date)
     Private failure As Exception
     Private ReadOnly timers As New Stack(Of Timer)
 
@@ -66,7 +67,7 @@ Class Dialogs
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 Dim a As Object = If(answers.Count > 0 AndAlso TypeOf answers.Peek() Is DialogResult, answers.Dequeue(), DialogResult.OK)
                 f.DialogResult = CType(a, DialogResult)
-            ElseIf answers.Count > 0 AndAlso TypeOf answers.Peek() Is Action(Of Form) AndAlso f.Visible AndAlso Not seen.Add(f) AndAlso handled.Add(f) Then
+            ElseIf answers.Count > 0 AndAlso TypeOf answers.Peek() Is Action(Of Form) AndAlso f.Visible AndAlso Ready(f) AndAlso handled.Add(f) Then
                 StartTimer()
                 Try
                     CType(answers.Dequeue(), Action(Of Form))(f)
@@ -78,6 +79,11 @@ Class Dialogs
             End If
         Next
     End Sub
+
+    Private Function Ready(ByVal f As Form) As Boolean
+        If Not seen.ContainsKey(f) Then seen(f) = Now
+        Return f.IsHandleCreated AndAlso Now - seen(f) > TimeSpan.FromMilliseconds(400)
+    End Function
 
     Sub Dispose() Implements IDisposable.Dispose
         While timers.Count > 0
