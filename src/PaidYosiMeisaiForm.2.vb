@@ -394,12 +394,9 @@ Partial Public Class PaidYosiMeisaiForm
         ' This shows the product of the two fields, e.g. 5 and 4 give 20. Both fields' handlers
         ' recompute it so either edit updates the total.
         Mei_Sosu.Value = Val(Mei_Gyo.Text) * Val(Mei_Ret.Text)
-        ' Mono's EndEdit pulls no bound value into the row (.NET does), and 総数 is never left by the user.
-        Mei_Sosu.DataBindings("Value").WriteValue()
     End Sub
     Private Sub Mei_Ret_Validated(sender As Object, e As EventArgs) Handles Mei_Ret.Validated
         Mei_Sosu.Value = Val(Mei_Gyo.Text) * Val(Mei_Ret.Text)
-        Mei_Sosu.DataBindings("Value").WriteValue()
     End Sub
 
     Private Sub SbName_DropDownClosed(sender As Object, e As EventArgs) Handles SbName.DropDownClosed
