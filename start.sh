@@ -15,5 +15,5 @@ for i in $(seq 100); do (exec 3<>/dev/tcp/127.0.0.1/14330) 2>/dev/null && break;
 if [ -n "$DISPLAY" ]; then
   mono src/bin/Debug/net48/BankPaider.exe
 else
-  xvfb-run -a -s "-screen 0 1280x1024x24" mono src/bin/Debug/net48/BankPaider.exe
+  xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" mono src/bin/Debug/net48/BankPaider.exe
 fi

@@ -13,7 +13,7 @@ trap 'kill $SQLPID 2>/dev/null; rm -rf "$DATA"' EXIT
 for i in $(seq 50); do (exec 3<>/dev/tcp/127.0.0.1/14330) 2>/dev/null && break; sleep 0.2; done
 XUNIT=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe
 set +e
-timeout 2400 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$XUNIT" tests/BankPaider.Tests/bin/Debug/net48/BankPaider.Tests.dll \
+timeout 2400 xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" mono "$XUNIT" tests/BankPaider.Tests/bin/Debug/net48/BankPaider.Tests.dll \
   -noappdomain -parallel none -nocolor | tee "$DATA/xunit.log"
 RC=${PIPESTATUS[0]}
 set -e

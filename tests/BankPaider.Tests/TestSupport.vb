@@ -37,8 +37,6 @@ Class Dialogs
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly answers As New Queue(Of Object)
     Private ReadOnly handled As New HashSet(Of Form)
-    ' A dialog is answered once it has been up a while: its load may pump messages (DoEvents) before its modal loop runs.
-    Private ReadOnly seen As New Dictionary(Of Form, Date)
     Private failure As Exception
     Private ReadOnly timers As New Stack(Of Timer)
 
@@ -60,29 +58,37 @@ Class Dialogs
     End Sub
 
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
-        For Each f As Form In New ArrayList(Application.OpenForms)
-            If Not f.Modal Then Continue For
-            If f.GetType().Name = "MessageBoxForm" Then
-                If f.DialogResult <> DialogResult.None Then Continue For
-                Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-                Dim a As Object = If(answers.Count > 0 AndAlso TypeOf answers.Peek() Is DialogResult, answers.Dequeue(), DialogResult.OK)
-                f.DialogResult = CType(a, DialogResult)
-            ElseIf answers.Count > 0 AndAlso TypeOf answers.Peek() Is Action(Of Form) AndAlso f.Visible AndAlso Ready(f) AndAlso handled.Add(f) Then
-                StartTimer()
-                Try
-                    CType(answers.Dequeue(), Action(Of Form))(f)
-                Catch ex As Exception
-                    failure = If(failure, ex)
-                    f.Close()
-                End Try
-                timers.Pop().Dispose()
-            End If
-        Next
+        Dim f As Form = LoopForm()
+        If f Is Nothing OrElse Not f.Modal Then Return
+        If f.GetType().Name = "MessageBoxForm" Then
+            If f.DialogResult <> DialogResult.None Then Return
+            Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+            Dim a As Object = If(answers.Count > 0 AndAlso TypeOf answers.Peek() Is DialogResult, answers.Dequeue(), DialogResult.OK)
+            f.DialogResult = CType(a, DialogResult)
+        ElseIf answers.Count > 0 AndAlso TypeOf answers.Peek() Is Action(Of Form) AndAlso handled.Add(f) Then
+            StartTimer()
+            Try
+                CType(answers.Dequeue(), Action(Of Form))(f)
+            Catch ex As Exception
+                failure = If(failure, ex)
+                f.Close()
+            End Try
+            timers.Pop().Dispose()
+        End If
     End Sub
 
-    Private Function Ready(ByVal f As Form) As Boolean
-        If Not seen.ContainsKey(f) Then seen(f) = Now
-        Return f.IsHandleCreated AndAlso Now - seen(f) > TimeSpan.FromMilliseconds(400)
+    ' The form whose modal loop (Mono's Application.RunLoop) dispatches this tick; Nothing while messages are
+    ' pumped by DoEvents, as a form's Load or VisibleChanged may do before its modal loop runs.
+    Private Shared Function LoopForm() As Form
+        For Each frame In New StackTrace().GetFrames()
+            Dim m = frame.GetMethod()
+            If m.Name = "DoEvents" AndAlso m.DeclaringType.Assembly Is GetType(Form).Assembly Then Return Nothing
+            If m.Name = "RunLoop" AndAlso m.DeclaringType Is GetType(Application) Then
+                Dim thread = GetType(Application).GetNestedType("MWFThread", BindingFlags.NonPublic)
+                Return CType(thread.GetProperty("Context").GetValue(thread.GetProperty("Current").GetValue(Nothing)), ApplicationContext).MainForm
+            End If
+        Next
+        Return Nothing
     End Function
 
     Sub Dispose() Implements IDisposable.Dispose
