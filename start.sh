@@ -4,7 +4,7 @@
 # Printed and faxed pages are written as PNG files to $AR_PRINTER_DIR (default ~/.bankpaider/printer).
 set -e
 cd "$(dirname "$0")"
-export MONO_IOMAP=all LANG=ja_JP.SJIS LC_ALL=ja_JP.SJIS
+export LANG=ja_JP.SJIS LC_ALL=ja_JP.SJIS
 export AR_PRINTER_DIR=${AR_PRINTER_DIR:-~/.bankpaider/printer}
 dotnet build src/BankPaider.vbproj -nologo -v q
 mkdir -p ~/.bankpaider

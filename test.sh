@@ -3,7 +3,7 @@
 # and runs the tests under Xvfb and Mono. Prints "N passed, N failed" last.
 set -e
 cd "$(dirname "$0")"
-export MONO_IOMAP=all LANG=ja_JP.SJIS LC_ALL=ja_JP.SJIS
+export LANG=ja_JP.SJIS LC_ALL=ja_JP.SJIS
 dotnet build tests/BankPaider.Tests/BankPaider.Tests.vbproj -nologo -v q
 dotnet build stubs/SqlServer/SqlServerStandIn.vbproj -nologo -v q
 DATA=$(mktemp -d)

@@ -779,10 +779,10 @@ Partial Public Class PaidFuriMeisaiForm
 		drTori = PaiderNewDataSet.PAIDTORI.Rows(0)
 		If drTori.Item("FD_FolderName").ToString <> Nothing Then
 			sFileName = drTori.Item("FD_FolderName").ToString
-			' A backslash is inserted only when the folder text has none at all; a folder
+			' A separator is inserted only when the folder text has no backslash at all; a folder
 			' containing one is joined to the file name as it is.
 			If sFileName.IndexOf("\") < 0 Then
-				sFileName += "\" + drTori.Item("FD_FileName").ToString
+				sFileName += Path.DirectorySeparatorChar + drTori.Item("FD_FileName").ToString
 			Else
 				sFileName += drTori.Item("FD_FileName").ToString
 			End If
