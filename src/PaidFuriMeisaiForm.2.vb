@@ -410,8 +410,10 @@ Partial Public Class PaidFuriMeisaiForm
             'ボタンの状態設定
             ButtonInit()
         Else
+            ' Ends the dialog as Close does on .NET, validating no box: Mono's Close validates each one,
+            ' and SbName's and ToName's rebuild the payee list from the header just removed.
+            DialogResult = DialogResult.Cancel
             Dispose()
-            Close()
         End If
 
         LblMes.Text = vbNullString

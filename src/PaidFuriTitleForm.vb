@@ -30,9 +30,9 @@ Public Class PaidFuriTitleForm
     Public nHeadKbn As Integer
     ''' <summary>
     ''' This reloads every time the form becomes active, including when it returns from the detail
-    ''' dialog.
+    ''' dialog. Mono raises no Activated without a window manager, so showing the form again runs it too.
     ''' </summary>
-    Private Sub PaidFuriTitleForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub PaidFuriTitleForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated, Me.VisibleChanged
         '再描画の内容のためのコールド
         Call GetTitleData()
     End Sub

@@ -36,7 +36,8 @@ Class Dialogs
 
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly answers As New Queue(Of Object)
-    Private ReadOnly handled As New HashSet(Of Form)
+    ' The modal loops answered: each ShowDialog runs one, also of a form shown again.
+    Private ReadOnly handled As New HashSet(Of ApplicationContext)
     Private failure As Exception
     Private ReadOnly timers As New Stack(Of Timer)
 
@@ -58,14 +59,15 @@ Class Dialogs
     End Sub
 
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
-        Dim f As Form = LoopForm()
-        If f Is Nothing OrElse Not f.Modal Then Return
+        Dim loopContext = ModalLoop()
+        If loopContext Is Nothing OrElse loopContext.MainForm Is Nothing OrElse Not loopContext.MainForm.Modal Then Return
+        Dim f = loopContext.MainForm
         If f.GetType().Name = "MessageBoxForm" Then
             If f.DialogResult <> DialogResult.None Then Return
             Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
             Dim a As Object = If(answers.Count > 0 AndAlso TypeOf answers.Peek() Is DialogResult, answers.Dequeue(), DialogResult.OK)
             f.DialogResult = CType(a, DialogResult)
-        ElseIf answers.Count > 0 AndAlso TypeOf answers.Peek() Is Action(Of Form) AndAlso handled.Add(f) Then
+        ElseIf answers.Count > 0 AndAlso TypeOf answers.Peek() Is Action(Of Form) AndAlso handled.Add(loopContext) Then
             StartTimer()
             Try
                 CType(answers.Dequeue(), Action(Of Form))(f)
@@ -77,15 +79,15 @@ Class Dialogs
         End If
     End Sub
 
-    ' The form whose modal loop (Mono's Application.RunLoop) dispatches this tick; Nothing while messages are
+    ' The modal loop (Mono's Application.RunLoop) that dispatches this tick; Nothing while messages are
     ' pumped by DoEvents, as a form's Load or VisibleChanged may do before its modal loop runs.
-    Private Shared Function LoopForm() As Form
+    Private Shared Function ModalLoop() As ApplicationContext
         For Each frame In New StackTrace().GetFrames()
             Dim m = frame.GetMethod()
             If m.Name = "DoEvents" AndAlso m.DeclaringType.Assembly Is GetType(Form).Assembly Then Return Nothing
             If m.Name = "RunLoop" AndAlso m.DeclaringType Is GetType(Application) Then
                 Dim thread = GetType(Application).GetNestedType("MWFThread", BindingFlags.NonPublic)
-                Return CType(thread.GetProperty("Context").GetValue(thread.GetProperty("Current").GetValue(Nothing)), ApplicationContext).MainForm
+                Return CType(thread.GetProperty("Context").GetValue(thread.GetProperty("Current").GetValue(Nothing)), ApplicationContext)
             End If
         Next
         Return Nothing

@@ -288,11 +288,37 @@ Public Class TransferJobTests
         Assert.Equal("1,1,1", Meisai("S_State"))
     End Sub
 
+    ' Approves the first sheet the form lists (and withdraws the second, if asked).
+    Shared Function Approve(ByVal number As String, ByVal sheets As Integer, Optional ByVal withdrawSecond As Boolean = False) As Action(Of Form)
+        Return Sub(f)
+                   Dim s = CType(f, PaidSyouninForm)
+                   Assert.Equal(sheets, s.FpSpread1_Sheet1.RowCount)
+                   Cell(s.FpSpread1, 0, 6, number)
+                   Cell(s.FpSpread1, 0, 7, Nothing)
+                   If withdrawSecond Then Cell(s.FpSpread1, 1, 8, Nothing)
+                   s.ButtonKosin.PerformClick()
+                   s.ButtonMenu.PerformClick()
+               End Sub
+    End Function
+
     <Fact>
-    Sub OneSheetIsApprovedAnotherWithdrawnAndTheApprovedLinesArePaid()
-        Dim sent As String = Nothing
+    Sub OneSheetIsApprovedAnotherWithdrawnAndTheApprovedLinesArePaidUntilNoneIsLeft()
+        Dim sent As String = Nothing, paid As String = Nothing
+        Dim lists As New List(Of String)
         FaxLayout(2)
-        Using d As New Dialogs(NewFromList, New Action(Of Form)(
+        Using d As New Dialogs(New Action(Of Form)(
+            Sub(f)
+                ' The request is reopened from the list; the list is usable again after the last 支払更新
+                ' has emptied the request and closed it.
+                Dim t = CType(f, PaidFuriTitleForm)
+                t.cmdNew.PerformClick()
+                RaiseGrid(t.FpSpread1, "CellDoubleClick", New FarPoint.Win.Spread.CellClickEventArgs(0, 0))
+                lists.Add(Listed(t))
+                Pick(t.SihaKubun, "支払済")
+                t.cmdSerch.PerformClick()
+                lists.Add(Listed(t))
+                t.ButtonMenu.PerformClick()
+            End Sub), New Action(Of Form)(
             Sub(f)
                 Dim m = CType(f, PaidFuriMeisaiForm)
                 NewHeader(m, "FAX")
@@ -302,25 +328,26 @@ Public Class TransferJobTests
                 sent = Meisai("SndBan") & "/" & Meisai("TuBan") & "/" & Meisai("TuGyo")
                 m.ButtonSyonin.PerformClick()
                 m.ButtonSKosin.PerformClick()
-                If Not m.IsDisposed Then m.ButtonMenu.PerformClick()
-            End Sub), New Action(Of Form)(AddressOf SendFax), New Action(Of Form)(
+                paid = Meisai("SihaKin", "Kubn = 2") & "/" & Meisai("S_State", "Kubn = 2") & "/" & Meisai("SihaKin", "Kubn = 1") & "/" & Meisai("S_State", "Kubn = 1")
+                m.ButtonMenu.PerformClick()
+            End Sub), New Action(Of Form)(AddressOf SendFax), Approve("K-0001", 2, True), New Action(Of Form)(
             Sub(f)
-                Dim s = CType(f, PaidSyouninForm)
-                Assert.Equal(2, s.FpSpread1_Sheet1.RowCount)
-                Cell(s.FpSpread1, 0, 6, "K-0001")
-                Cell(s.FpSpread1, 0, 7, Nothing)
-                Cell(s.FpSpread1, 1, 8, Nothing)
-                s.ButtonKosin.PerformClick()
-                s.ButtonMenu.PerformClick()
-            End Sub))
+                ' The withdrawn line is sent again, approved and paid: nothing is left and the form closes.
+                Dim m = CType(f, PaidFuriMeisaiForm)
+                m.ButtonFaxSend.PerformClick()
+                m.ButtonSyonin.PerformClick()
+                m.ButtonSKosin.PerformClick()
+            End Sub), New Action(Of Form)(AddressOf SendFax), Approve("K-0002", 1))
             Instance(Of PaidFuriTitleForm)().ShowDialog()
         End Using
         ' Two lines a sheet: sheets 1 and 2 of send 1.
         Assert.Equal("1,1,1/1,1,2/1,2,1", sent)
-        Assert.Equal("5000,20000", Meisai("SihaKin", "Kubn = 2"))
-        Assert.Equal("9,9", Meisai("S_State", "Kubn = 2"))
-        Assert.Equal("50000", Meisai("SihaKin", "Kubn = 1"))
-        Assert.Equal("", Meisai("S_State", "Kubn = 1"))   ' withdrawn: back to unsent
+        ' The withdrawn line goes back to unsent.
+        Assert.Equal("5000,20000/9,9/50000/", paid)
+        Assert.Equal("5000,20000,50000", Meisai("SihaKin", "Kubn = 2"))
+        Assert.Equal("", Meisai("SihaKin", "Kubn = 1"))
+        Assert.Equal({"", "1"}, lists)
+        Instance(Of PaidFuriTitleForm)().Dispose()   ' the program's list keeps its 支払区分; the next test's starts anew
     End Sub
 
     <Fact>
