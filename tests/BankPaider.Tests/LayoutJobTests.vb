@@ -145,7 +145,7 @@ Public Class LayoutJobTests
                 f.Close()
             End Sub), DialogResult.OK, New Action(Of Form)(
             Sub(a)
-                Dim ar = CType(a, PaidFaxARForm)
+                Dim ar = TransferJobTests.ReportReady(a)
                 Dim rpt = CType(GetType(PaidFaxARForm).GetField("rpt", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(ar), PaidFaxPrintReport)
                 Dim detail = CType(GetType(PaidFaxPrintReport).GetProperty("Detail", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(rpt), DataDynamics.ActiveReports.Section)
                 boxes.AddRange(detail.Controls.Cast(Of DataDynamics.ActiveReports.ARControl)())

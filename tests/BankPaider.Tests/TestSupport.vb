@@ -79,16 +79,18 @@ Class Dialogs
         End If
     End Sub
 
-    ' The modal loop (Mono's Application.RunLoop) that dispatches this tick; Nothing while messages are
-    ' pumped by DoEvents, as a form's Load or VisibleChanged may do before its modal loop runs.
+    ' The modal loop (Mono's Application.RunLoop) whose own GetMessage fires this tick; Nothing while messages
+    ' are pumped otherwise (DoEvents, Mono's wait for a window), as a form's Load may do before its modal loop runs.
     Private Shared Function ModalLoop() As ApplicationContext
+        Dim pumped As Boolean   ' past the timer's own frames
         For Each frame In New StackTrace().GetFrames()
             Dim m = frame.GetMethod()
-            If m.Name = "DoEvents" AndAlso m.DeclaringType.Assembly Is GetType(Form).Assembly Then Return Nothing
             If m.Name = "RunLoop" AndAlso m.DeclaringType Is GetType(Application) Then
                 Dim thread = GetType(Application).GetNestedType("MWFThread", BindingFlags.NonPublic)
                 Return CType(thread.GetProperty("Context").GetValue(thread.GetProperty("Current").GetValue(Nothing)), ApplicationContext)
             End If
+            If pumped AndAlso Not m.DeclaringType.Name.StartsWith("XplatUI") Then Return Nothing
+            pumped = pumped OrElse m.Name = "FireTick"
         Next
         Return Nothing
     End Function

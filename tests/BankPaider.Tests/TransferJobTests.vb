@@ -218,14 +218,20 @@ Public Class TransferJobTests
 
     ' Waits for PaidFaxARForm's report, sends it and closes.
     Shared Sub SendFax(ByVal f As Form)
-        Dim fx = CType(f, PaidFaxARForm)
-        Dim until = Now.AddSeconds(20)
-        While Not fx.ButtonEnd.Enabled AndAlso Now < until
-            Application.DoEvents()
-        End While
+        Dim fx = ReportReady(f)
         fx.ButtonSend.PerformClick()
         fx.ButtonEnd.PerformClick()
     End Sub
+
+    ' The form makes its report from a message that it posts when shown.
+    Shared Function ReportReady(ByVal f As Form) As PaidFaxARForm
+        Dim fx = CType(f, PaidFaxARForm)
+        Dim until = Now.AddSeconds(20)
+        Do
+            Application.DoEvents()
+        Loop While Not fx.ButtonEnd.Enabled AndAlso Now < until
+        Return fx
+    End Function
 
     <Fact>
     Sub ARequestIsSentByFaxAndSentAgain()
