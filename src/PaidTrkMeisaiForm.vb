@@ -123,8 +123,6 @@ Public Class PaidTrkMeisaiForm
             ' A new batch starts with medium code 1.
             PaiderNewDataSet.Tables("PAIDTRKHEAD").Rows(0).Item("BtCode") = 1
             PaiderNewDataSet.Tables("PAIDTRKHEAD").Rows(0).Item("BtName") = "FAX"
-            ' The new header stays in edit until EndEdit, as under .NET: Mono would otherwise refill every field from the row whenever one writes back.
-            CType(PAIDTRKHEADBindingSource.Current, DataRowView).BeginEdit()
             Mode.Text = "登　録"
             nMode = -1
             TbCode.Text = Nothing

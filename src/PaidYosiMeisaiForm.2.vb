@@ -81,8 +81,6 @@ Partial Public Class PaidYosiMeisaiForm
             Me.PaiderNewDataSet.Tables("PAIDYOSIHEAD").Rows.Add(YOSIHEADrow)
 
             Me.PaiderNewDataSet.Tables("PAIDYOSIHEAD").Rows(0).Item("Code") = nYosiBan
-            ' The new header stays in edit until EndEdit, as under .NET: Mono would otherwise refill every field from the row whenever one writes back.
-            CType(Me.PAIDYOSIHEADBindingSource.Current, DataRowView).BeginEdit()
             Mode.Text = "登　録"
             nMode = -1
         End If

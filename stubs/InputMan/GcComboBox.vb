@@ -25,6 +25,7 @@ Namespace GrapeCity.Win.Editors
         Private _boundList As IList
         Private _listDirty As Boolean
         Private _settingText As Boolean
+        Private _filling As Boolean     ' a binding is setting Tag or Text from the data source
         Private _modified As Boolean
         Private _readOnly As Boolean
         Private _textSubItemIndex As Integer
@@ -37,6 +38,12 @@ Namespace GrapeCity.Win.Editors
             _sideButtons = New SideButtonCollection(Me)
             DrawMode = DrawMode.OwnerDrawFixed
             IntegralHeight = False
+            AddHandler DataBindings.CollectionChanged,
+                Sub(sender As Object, e As CollectionChangeEventArgs)
+                    Dim b = TryCast(e.Element, Binding)
+                    If e.Action = CollectionChangeAction.Add AndAlso b IsNot Nothing Then AddHandler b.Format, Sub(s As Object, ce As ConvertEventArgs) _filling = True
+                End Sub
+            FollowRow(Me)
         End Sub
 
         Public Sub New(ByVal container As IContainer)
@@ -140,13 +147,15 @@ Namespace GrapeCity.Win.Editors
             End Set
         End Property
 
-        ' Text set by code leaves Modified False; an item whose text matches becomes selected.
+        ' Text set by code leaves Modified False; an item whose text matches becomes selected. It is
+        ' written back to its binding, as GcTextBox's is.
         Public Overrides Property Text() As String
             Get
                 Return MyBase.Text
             End Get
             Set(ByVal value As String)
                 EnsureItems()
+                Dim changed = value <> MyBase.Text
                 _settingText = True
                 Try
                     MyBase.Text = value
@@ -154,6 +163,20 @@ Namespace GrapeCity.Win.Editors
                     _settingText = False
                 End Try
                 _modified = False
+                WriteBack(Me, changed, _filling, "Text")
+            End Set
+        End Property
+
+        ' Tag set by code is written back as Text is (the designers bind codes to Tag).
+        <Bindable(True)>
+        Public Shadows Property Tag() As Object
+            Get
+                Return MyBase.Tag
+            End Get
+            Set(ByVal value As Object)
+                Dim changed = Not Equals(value, MyBase.Tag)
+                MyBase.Tag = value
+                WriteBack(Me, changed, _filling, "Tag")
             End Set
         End Property
 

@@ -40,6 +40,7 @@ Namespace GrapeCity.Win.Editors
                                             If "".Equals(ce.Value) AndAlso ce.DesiredType IsNot GetType(String) Then ce.Value = DBNull.Value
                                         End Sub
                 End Sub
+            FollowRow(Me)
         End Sub
 
         Public Sub New(ByVal container As IContainer)
@@ -128,12 +129,7 @@ Namespace GrapeCity.Win.Editors
             _value = v
             ShowText()
             If changed Then OnValueChanged(EventArgs.Empty)
-            If _filling Then
-                _filling = False
-            ElseIf changed Then
-                WriteBack(Me, "Value")
-                WriteBack(Me, "Text")
-            End If
+            WriteBack(Me, changed, _filling, "Value", "Text")
         End Sub
 
         Private Sub ShowText()

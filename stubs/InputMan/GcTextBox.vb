@@ -27,6 +27,7 @@ Namespace GrapeCity.Win.Editors
                                             If "".Equals(ce.Value) AndAlso ce.DesiredType IsNot GetType(String) Then ce.Value = DBNull.Value
                                         End Sub
                 End Sub
+            FollowRow(Me)
         End Sub
 
         Public Sub New(ByVal container As IContainer)
@@ -48,11 +49,7 @@ Namespace GrapeCity.Win.Editors
                     _settingText = False
                 End Try
                 _modified = False
-                If _filling Then
-                    _filling = False
-                ElseIf changed Then
-                    WriteBack(Me, "Text")
-                End If
+                WriteBack(Me, changed, _filling, "Text")
             End Set
         End Property
 
@@ -65,11 +62,7 @@ Namespace GrapeCity.Win.Editors
             Set(ByVal value As Object)
                 Dim changed = Not Equals(value, MyBase.Tag)
                 MyBase.Tag = value
-                If _filling Then
-                    _filling = False
-                ElseIf changed Then
-                    WriteBack(Me, "Tag")
-                End If
+                WriteBack(Me, changed, _filling, "Tag")
             End Set
         End Property
 

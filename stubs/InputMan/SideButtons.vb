@@ -78,19 +78,47 @@ Namespace GrapeCity.Win.Editors
         Private ReadOnly NullMarker As New Object()
 
         ' Mono's EndCurrentEdit does not first pull every control's value into the data source as .NET's
-        ' does, so a bound property set by code is written back at once (not from inside another write-back,
-        ' whose refill of the row's fields would loop).
-        Private _writing As Boolean
-        Friend Sub WriteBack(ByVal c As Control, ByVal prop As String)
-            If _writing Then Return
-            _writing = True
-            Try
+        ' does, so a bound property that code changed is written back at once; one that its binding set
+        ' (filling, from the binding's Format) is not.
+        Friend Sub WriteBack(ByVal c As Control, ByVal changed As Boolean, ByRef filling As Boolean, ByVal ParamArray props() As String)
+            If filling Then
+                filling = False
+            ElseIf changed Then
                 For Each b As Binding In c.DataBindings
-                    If b.PropertyName = prop AndAlso b.IsBinding Then b.WriteValue()
+                    If Array.IndexOf(props, b.PropertyName) >= 0 AndAlso b.IsBinding Then b.WriteValue()
                 Next
-            Finally
-                _writing = False
-            End Try
+            End If
+        End Sub
+
+        ' A box follows its row as under .NET. Mono's CurrencyManager shows a value that code puts into
+        ' the current row only while it edits that row, and then refills every box from the row whenever
+        ' one binding writes back, so that the second binding of a box (Tag, then Text) loses its value
+        ' before it is written. Here a change of the current row is shown at once, and the change that a
+        ' binding's write makes refills no box.
+        Private _writing As Boolean     ' from a binding's Parse until its list tells of the change
+        Private _written As System.ComponentModel.ListChangedEventArgs
+        Friend Sub FollowRow(ByVal c As Control)
+            AddHandler c.DataBindings.CollectionChanged,
+                Sub(sender As Object, e As System.ComponentModel.CollectionChangeEventArgs)
+                    Dim b = TryCast(e.Element, Binding)
+                    Dim list = TryCast(b?.DataSource, System.ComponentModel.IBindingList)
+                    If e.Action <> System.ComponentModel.CollectionChangeAction.Add OrElse list Is Nothing Then Return
+                    AddHandler b.Parse, Sub(s As Object, ce As ConvertEventArgs) _writing = True
+                    AddHandler b.Format, Sub(s As Object, ce As ConvertEventArgs)
+                                             If _writing Then ce.Value = System.ComponentModel.TypeDescriptor.GetProperties(c)(b.PropertyName).GetValue(c)
+                                         End Sub
+                    ' Mono's CurrencyManager hears of the change first.
+                    AddHandler list.ListChanged,
+                        Sub(s As Object, le As System.ComponentModel.ListChangedEventArgs)
+                            If _writing Then
+                                _writing = False
+                                _written = le
+                            ElseIf le IsNot _written AndAlso le.ListChangedType = System.ComponentModel.ListChangedType.ItemChanged AndAlso
+                                   b.IsBinding AndAlso le.NewIndex = b.BindingManagerBase.Position Then
+                                b.ReadValue()
+                            End If
+                        End Sub
+                End Sub
         End Sub
 
     End Module

@@ -99,6 +99,7 @@ Public Class LayoutJobTests
     <Fact>
     Sub AnExistingLayoutIsCopiedIntoANewOne()
         SavedLayout(1)
+        Dim sosu As Decimal? = Nothing
         Dim t = RegisteredJobTests.Instance(Of PaidYosiTitleForm)()
         t.Show()
         Using d As New Dialogs(New Action(Of Form)(
@@ -112,6 +113,7 @@ Public Class LayoutJobTests
                 RegisteredJobTests.Pick(m.ToName, "都度")
                 m.ButtonHead.PerformClick()
                 m.ButtonRyuyo.PerformClick()
+                sosu = m.Mei_Sosu.Value   ' the copied header shows before it is saved
                 m.ButtonKosin.PerformClick()
                 f.Close()
             End Sub), DialogResult.OK, New Action(Of Form)(
@@ -124,6 +126,7 @@ Public Class LayoutJobTests
         t.Close()
         Assert.Equal("3,3", CStr(Db.Exec("SELECT GROUP_CONCAT(CAST(n AS varchar), ',') FROM (SELECT COUNT(*) AS n FROM PAIDYOSIMEISAI GROUP BY Code)")))
         Assert.Equal(6, CInt(Db.Exec("SELECT Mei_Sosu FROM PAIDYOSIHEAD WHERE Code = 2")))
+        Assert.Equal(6D, sosu)
         Assert.Equal("1010,3090,3070", CStr(Db.Exec("SELECT GROUP_CONCAT(CAST(v AS varchar), ',') FROM (SELECT I_Code AS v FROM PAIDYOSIMEISAI WHERE Code = 2 ORDER BY Gyo)")))
     End Sub
 

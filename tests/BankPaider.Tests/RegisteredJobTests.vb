@@ -67,11 +67,13 @@ Public Class RegisteredJobTests
 
     <Fact>
     Sub ABatchIsCreatedFromThePayeesEditedSavedReopenedAndDeleted()
+        Dim medium As String = Nothing
         Dim t = Instance(Of PaidTrkTitleForm)()
         t.Show()
         Using d As New Dialogs(New Action(Of Form)(
             Sub(f)
                 Dim m = CType(f, PaidTrkMeisaiForm)
+                medium = m.BtName.Text   ' a new batch starts as FAX
                 NewBatch(m)
                 m.ButtonRyuyo.PerformClick()
                 m.FpSpread1.ActiveSheet.SetActiveCell(1, 1)
@@ -84,6 +86,7 @@ Public Class RegisteredJobTests
         End Using
         Assert.Equal("1,1,1,1", CStr(Db.Exec("SELECT GROUP_CONCAT(v, ',') FROM (SELECT Code AS v FROM PAIDTRKHEAD UNION ALL SELECT TbCode FROM PAIDTRKHEAD UNION ALL SELECT SbCode FROM PAIDTRKHEAD UNION ALL SELECT BtCode FROM PAIDTRKHEAD)")))
         Assert.Equal("月末払い", CStr(Db.Exec("SELECT YosiName FROM PAIDTRKHEAD")))
+        Assert.Equal("FAX", medium)
         ' Three payees (the account's limit) were read; the second line was deleted and the rest renumbered.
         Assert.Equal("1,2", Lines("Gyo"))
         Assert.Equal("1,3", Lines("F_Code"))

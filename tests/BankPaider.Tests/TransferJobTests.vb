@@ -89,7 +89,7 @@ Public Class TransferJobTests
         Leave(m.PayDay)
         Pick(m.SbName, "普通")
         Pick(m.BtName, medium)
-        Pick(m.ToName, "都度")
+        If m.ToName.Enabled Then Pick(m.ToName, "都度")   ' FD sets it in code
         m.ButtonHead.PerformClick()
     End Sub
 
@@ -260,6 +260,39 @@ Public Class TransferJobTests
         Instance(Of PaidFaxARForm)().Dispose()   ' 再送 leaves the program's instance closed, not disposed; the next test's Dialogs needs a new one
         Assert.Equal("2,2,2", Meisai("SndKaisu"))   ' the whole sheet of the ticked line goes again
         Assert.Equal(2, IO.Directory.GetFiles(PrinterDir).Length)
+    End Sub
+
+    ' 支払番号 shows the number that the form gives a new request, so leaving it keeps it; 媒体 FD sets
+    ' 登録 in code. The names picked or set are saved and listed with their codes, also for the next
+    ' request of the run.
+    <Fact>
+    Sub ANewHeaderShowsItsNumberAndSavesTheKindsPickedOrSetInCode()
+        Dim shown As New List(Of String)
+        Dim listed As String = Nothing
+        Dim header = Function(medium As String) New Action(Of Form)(
+            Sub(f)
+                Dim m = CType(f, PaidFuriMeisaiForm)
+                shown.Add(m.GcNumBan.Text)
+                Leave(m.GcNumBan)
+                NewHeader(m, medium)
+                shown.Add(m.SbName.Text & "/" & m.BtName.Text & "/" & m.ToName.Text)
+                m.ButtonMenu.PerformClick()
+            End Sub)
+        Using d As New Dialogs(NewFromList, header("FD"), New Action(Of Form)(
+            Sub(f)
+                Dim t = CType(f, PaidFuriTitleForm)
+                t.cmdNew.PerformClick()
+                With t.FpSpread1_Sheet1   ' columns 8 to 10: 種別, 媒体, 登録
+                    listed = String.Join(",", Enumerable.Range(0, .RowCount).Select(Function(r) .Cells(r, 8).Text & "/" & .Cells(r, 9).Text & "/" & .Cells(r, 10).Text))
+                End With
+                t.ButtonMenu.PerformClick()
+            End Sub), header("FAX"))
+            Instance(Of PaidFuriTitleForm)().ShowDialog()
+            Instance(Of PaidFuriTitleForm)().ShowDialog()
+            Assert.Equal({"更新しますか？", "更新しますか？"}, d.Messages)
+        End Using
+        Assert.Equal({"1", "普通/FD/都度", "2", "普通/FAX/都度"}, shown)
+        Assert.Equal("普通/FD/都度,普通/FAX/都度", listed)
     End Sub
 
     <Fact>
