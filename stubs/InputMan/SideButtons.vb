@@ -87,6 +87,7 @@ Namespace GrapeCity.Win.Editors
                 For Each b As Binding In c.DataBindings
                     If Array.IndexOf(props, b.PropertyName) >= 0 AndAlso b.IsBinding Then b.WriteValue()
                 Next
+                _writing = False
             End If
         End Sub
 
@@ -95,7 +96,7 @@ Namespace GrapeCity.Win.Editors
         ' one binding writes back, so that the second binding of a box (Tag, then Text) loses its value
         ' before it is written. Here a change of the current row is shown at once, and the change that a
         ' binding's write makes refills no box.
-        Private _writing As Boolean     ' from a binding's Parse until its list tells of the change
+        Private _writing As Boolean     ' from a binding's Parse until its list tells of the change or the write is over
         Private _written As System.ComponentModel.ListChangedEventArgs
         Friend Sub FollowRow(ByVal c As Control)
             AddHandler c.DataBindings.CollectionChanged,
@@ -104,6 +105,9 @@ Namespace GrapeCity.Win.Editors
                     Dim list = TryCast(b?.DataSource, System.ComponentModel.IBindingList)
                     If e.Action <> System.ComponentModel.CollectionChangeAction.Add OrElse list Is Nothing Then Return
                     AddHandler b.Parse, Sub(s As Object, ce As ConvertEventArgs) _writing = True
+                    ' After the binding's own Validating handler: its write is over even where the list tells
+                    ' of none (a row in edit).
+                    AddHandler c.Validating, Sub(s As Object, ce As System.ComponentModel.CancelEventArgs) _writing = False
                     AddHandler b.Format, Sub(s As Object, ce As ConvertEventArgs)
                                              If _writing Then ce.Value = System.ComponentModel.TypeDescriptor.GetProperties(c)(b.PropertyName).GetValue(c)
                                          End Sub
