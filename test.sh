@@ -13,10 +13,18 @@ trap 'kill $SQLPID 2>/dev/null; rm -rf "$DATA"' EXIT
 for i in $(seq 50); do (exec 3<>/dev/tcp/127.0.0.1/14330) 2>/dev/null && break; sleep 0.2; done
 XUNIT=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe
 set +e
-timeout 2400 xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" mono "$XUNIT" tests/BankPaider.Tests/bin/Debug/net48/BankPaider.Tests.dll \
-  -noappdomain -parallel none -nocolor | tee "$DATA/xunit.log"
+timeout 900 xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" mono "$XUNIT" tests/BankPaider.Tests/bin/Debug/net48/BankPaider.Tests.dll \
+  -noappdomain -parallel none -nocolor 2>&1 | tee "$DATA/xunit.log"
 RC=${PIPESTATUS[0]}
 set -e
-awk '/Total: [0-9]+/ { for (i=1;i<=NF;i++) { if ($i=="Total:") t+=$(i+1); if ($i=="Errors:") e+=$(i+1); if ($i=="Failed:") f+=$(i+1) } }
-     END { gsub(",","",t); printf "%d passed, %d failed\n", t-f-e, f+e }' "$DATA/xunit.log"
+SUMMARY=$(awk '/Total: [0-9]+/ { for (i=1;i<=NF;i++) { if ($i=="Total:") t+=$(i+1); if ($i=="Errors:") e+=$(i+1); if ($i=="Failed:") f+=$(i+1) } }
+     END { gsub(",","",t); printf "%d passed, %d failed\n", t-f-e, f+e }' "$DATA/xunit.log")
+# At times libgdiplus aborts in a font finalizer while Mono exits (a double free in fontconfig), after the
+# runner has printed its summary: such a run is judged by its summary.
+if [ $RC -ne 0 ] && sed -n '/TEST EXECUTION SUMMARY/,$p' "$DATA/xunit.log" | grep -q "Native Crash Reporting" \
+   && [ "${SUMMARY##*, }" = "0 failed" ] && [ "${SUMMARY%% *}" != 0 ]; then
+  echo "(Mono crashed while exiting, after the tests)"
+  RC=0
+fi
+echo "$SUMMARY"
 exit $RC

@@ -2,6 +2,8 @@
 Public Class StartTests
     Sub New()
         Db.Clear("PAIDPASSWORD")
+        ' The lists that the menu opens start empty, whatever the other test classes (in any order) left.
+        Db.Clear("PAIDHEAD", "PAIDMEISAI", "PAIDTRKHEAD", "PAIDTRKMEISAI", "PAIDYOSIHEAD", "PAIDYOSIMEISAI")
         Db.Exec("INSERT INTO PAIDPASSWORD (UserID, Password, UserName) VALUES (@p0, @p1, @p2)", 1, "pass", "管理者")
         If Db.Exec("SELECT COUNT(*) FROM PAIDJISYA") = 0 Then Db.Exec("INSERT INTO PAIDJISYA (RowNo, JName, JKana) VALUES (1, @p0, @p1)", "自社", "ｼﾞｼｬ")
     End Sub
