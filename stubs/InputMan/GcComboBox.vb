@@ -38,12 +38,7 @@ Namespace GrapeCity.Win.Editors
             _sideButtons = New SideButtonCollection(Me)
             DrawMode = DrawMode.OwnerDrawFixed
             IntegralHeight = False
-            AddHandler DataBindings.CollectionChanged,
-                Sub(sender As Object, e As CollectionChangeEventArgs)
-                    Dim b = TryCast(e.Element, Binding)
-                    If e.Action = CollectionChangeAction.Add AndAlso b IsNot Nothing Then AddHandler b.Format, Sub(s As Object, ce As ConvertEventArgs) _filling = True
-                End Sub
-            FollowRow(Me)
+            FollowRow(Me, Sub() _filling = True)
         End Sub
 
         Public Sub New(ByVal container As IContainer)

@@ -29,7 +29,7 @@ Namespace GrapeCity.Win.Editors
             _displayFields = New DateDisplayFieldCollection(Me)
             _sideButtons = New SideButtonCollection(Me)
             ConvertValueBindings(Me, Function(v) CType(Convert.ToDateTime(v), Date?))
-            FollowRow(Me)
+            FollowRow(Me, Sub() Return)
         End Sub
 
         Public Sub New(ByVal container As IContainer)

@@ -28,19 +28,7 @@ Namespace GrapeCity.Win.Editors
             _sideButtons = New SideButtonCollection(Me)
             TextAlign = HorizontalAlignment.Right
             ConvertValueBindings(Me, Function(v) CType(Convert.ToDecimal(v), Decimal?))
-            ' An empty box bound by Text to a number column reads back as DBNull. .NET's Binding reads
-            ' Text back only once it changed; Mono's does so on every Validating (and Mono's Form.Close
-            ' validates every control), where "" would fail as a number and cancel the close.
-            AddHandler DataBindings.CollectionChanged,
-                Sub(sender As Object, e As CollectionChangeEventArgs)
-                    Dim b = TryCast(e.Element, Binding)
-                    If e.Action = CollectionChangeAction.Add AndAlso b IsNot Nothing Then AddHandler b.Format, Sub(s As Object, ce As ConvertEventArgs) _filling = True
-                    If e.Action <> CollectionChangeAction.Add OrElse b Is Nothing OrElse b.PropertyName <> "Text" Then Return
-                    AddHandler b.Parse, Sub(s As Object, ce As ConvertEventArgs)
-                                            If "".Equals(ce.Value) AndAlso ce.DesiredType IsNot GetType(String) Then ce.Value = DBNull.Value
-                                        End Sub
-                End Sub
-            FollowRow(Me)
+            FollowRow(Me, Sub() _filling = True)
         End Sub
 
         Public Sub New(ByVal container As IContainer)

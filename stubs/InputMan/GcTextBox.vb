@@ -16,18 +16,7 @@ Namespace GrapeCity.Win.Editors
 
         Public Sub New()
             _sideButtons = New SideButtonCollection(Me)
-            ' An empty box bound by Text to a number column reads back as DBNull, as on .NET; Mono's
-            ' Binding fails on "" and cancels the Validating that Mono's Form.Close runs for every control.
-            AddHandler DataBindings.CollectionChanged,
-                Sub(sender As Object, e As CollectionChangeEventArgs)
-                    Dim b = TryCast(e.Element, Binding)
-                    If e.Action = CollectionChangeAction.Add AndAlso b IsNot Nothing Then AddHandler b.Format, Sub(s As Object, ce As ConvertEventArgs) _filling = True
-                    If e.Action <> CollectionChangeAction.Add OrElse b Is Nothing OrElse b.PropertyName <> "Text" Then Return
-                    AddHandler b.Parse, Sub(s As Object, ce As ConvertEventArgs)
-                                            If "".Equals(ce.Value) AndAlso ce.DesiredType IsNot GetType(String) Then ce.Value = DBNull.Value
-                                        End Sub
-                End Sub
-            FollowRow(Me)
+            FollowRow(Me, Sub() _filling = True)
         End Sub
 
         Public Sub New(ByVal container As IContainer)

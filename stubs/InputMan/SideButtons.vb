@@ -98,12 +98,23 @@ Namespace GrapeCity.Win.Editors
         ' binding's write makes refills no box.
         Private _writing As Boolean     ' from a binding's Parse until its list tells of the change or the write is over
         Private _written As System.ComponentModel.ListChangedEventArgs
-        Friend Sub FollowRow(ByVal c As Control)
+        ' Each binding's Format also calls filling (the box then writes nothing back). An empty box bound by
+        ' Text to a number column reads back as DBNull: .NET's Binding reads Text back only once it changed;
+        ' Mono's does so on every Validating (and Mono's Form.Close validates every control), where "" would
+        ' fail as a number and cancel the close.
+        Friend Sub FollowRow(ByVal c As Control, ByVal filling As Action)
             AddHandler c.DataBindings.CollectionChanged,
                 Sub(sender As Object, e As System.ComponentModel.CollectionChangeEventArgs)
                     Dim b = TryCast(e.Element, Binding)
-                    Dim list = TryCast(b?.DataSource, System.ComponentModel.IBindingList)
-                    If e.Action <> System.ComponentModel.CollectionChangeAction.Add OrElse list Is Nothing Then Return
+                    If e.Action <> System.ComponentModel.CollectionChangeAction.Add OrElse b Is Nothing Then Return
+                    AddHandler b.Format, Sub(s As Object, ce As ConvertEventArgs) filling()
+                    If b.PropertyName = "Text" Then
+                        AddHandler b.Parse, Sub(s As Object, ce As ConvertEventArgs)
+                                                If "".Equals(ce.Value) AndAlso ce.DesiredType IsNot GetType(String) Then ce.Value = DBNull.Value
+                                            End Sub
+                    End If
+                    Dim list = TryCast(b.DataSource, System.ComponentModel.IBindingList)
+                    If list Is Nothing Then Return
                     AddHandler b.Parse, Sub(s As Object, ce As ConvertEventArgs) _writing = True
                     ' After the binding's own Validating handler: its write is over even where the list tells
                     ' of none (a row in edit).
