@@ -709,14 +709,17 @@ Module CommonModule
         ' In VB an empty string equals Nothing, so "" also returns Nothing.
         If str <> Nothing Then
 
-            ' FindString matches by prefix in column ix. Only the first prefix match is checked
+            ' FindString matches by prefix in column ix. Each prefix match is checked in turn
             ' for an exact match, and the value of column lx is returned for it.
-            i = cb.Items.FindString(str, -1, ix)
-            If i > -1 Then
+            Dim s As Integer = -1
+            Do
+                i = cb.Items.FindString(str, s, ix)
+                If i <= s Then Exit Do
                 If cb.Items(i).SubItems(ix).Value.ToString = str Then
                     Return cb.Items(i).SubItems(lx).Value
                 End If
-            End If
+                s = i
+            Loop
 
         End If
 
@@ -1226,12 +1229,12 @@ Module CommonModule
 
             iRow = GetZenHanMojisu(wStr, nMaxCnt, nsize)
 
-            ' nsize can only be below nMaxCnt when the walk ran out of bytes first. That means the
-            ' whole string fit, so the rest is padded.
-            If nsize < nMaxCnt Then
+            ' When every character was walked the whole string fit, so the rest is padded. A cut
+            ' before a double-byte character that would not fit leaves a byte filled with a space.
+            If iRow >= wStr.Length Then
                 iRet = wStr & Space(nMaxCnt - nsize)
             Else
-                iRet = Mid(wStr, 1, iRow)
+                iRet = Mid(wStr, 1, iRow) & Space(nMaxCnt - nsize)
             End If
 
         End If
@@ -1271,6 +1274,9 @@ Module CommonModule
             End If
 
             If KanjiCheck(ch) = 2 Then
+                If i + 1 >= nMax Then
+                    Exit For
+                End If
                 ' Skips the second byte of a double-byte character so it is not counted as a
                 ' character of its own.
                 i = i + 1
