@@ -53,7 +53,7 @@ Public Class PaidFuriForm
         '押してない場合はキャンセルバイ
 
         '新規の場合はエラーチェック
-        If TourokuCheck() = True Then
+        If ButtonDelete.Enabled = False AndAlso TourokuCheck() = True Then
             MsgBox("最大登録件数を超えるのでこれ以上登録できません。不要になったデータを削除して下さい。")
             Exit Sub
         End If
@@ -340,8 +340,8 @@ Public Class PaidFuriForm
 
     ''' <summary>
     ''' Loads every row of the current type into its own DataSet, so the bound table on screen is
-    ''' left as it is. At ROW_MAX (999) rows or more it returns True. It runs before every save, not
-    ''' only for new codes, so no save gets through until a row of that type is deleted.
+    ''' left as it is. At ROW_MAX (999) rows or more it returns True. It runs before saving a new
+    ''' code, so no new code is added until a row of that type is deleted.
     ''' </summary>
     Private Function TourokuCheck()
         '新規登録時の残りがあるかのチェック
