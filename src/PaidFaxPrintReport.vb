@@ -436,7 +436,7 @@ Public Class PaidFaxPrintReport
                             Return
                         End If
                     Else                '末頁
-                        If nPage + 1 <> nMaxPage Then
+                        If nPage + 1 <> GroupMaxPage() Then
                             Return
                         End If
                     End If
@@ -523,7 +523,7 @@ Public Class PaidFaxPrintReport
                             Return
                         End If
                     Else                '末頁
-                        If nPage + 1 <> nMaxPage Then
+                        If nPage + 1 <> GroupMaxPage() Then
                             Return
                         End If
                     End If
@@ -592,7 +592,7 @@ Public Class PaidFaxPrintReport
                             Return
                         End If
                     Else                '末頁
-                        If nPage + 1 <> nMaxPage Then
+                        If nPage + 1 <> GroupMaxPage() Then
                             Return
                         End If
                     End If
@@ -1519,7 +1519,7 @@ Public Class PaidFaxPrintReport
 
     ''' <summary>
     ''' Builds arSyokei, which holds the row count and FuriKin total for each page. It must run
-    ''' after nMeisaiCnt is set and while PAIDSENDMEISAI still holds every row. An empty table
+    ''' after nMeisaiCnt is set and while PAIDSENDMEISAI holds the rows being printed. An empty table
     ''' leaves arSyokei empty.
     ''' </summary>
     Private Sub SyokeiSet()
@@ -1640,7 +1640,16 @@ Public Class PaidFaxPrintReport
         If Static_ix < arSndHead.Count Then
             Call SendMeisaiRead(Static_ix)
             Static_ix += 1
+            Call SyokeiSet()
         End If
     End Sub
+
+    Private Function GroupMaxPage() As Integer
+        Dim nRows As Integer = gPaiderDS.PAIDSENDMEISAI.Rows.Count
+        If (nRows Mod nMeisaiCnt) = 0 Then
+            Return nRows \ nMeisaiCnt
+        End If
+        Return nRows \ nMeisaiCnt + 1
+    End Function
 
 End Class
