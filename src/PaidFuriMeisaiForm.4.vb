@@ -263,7 +263,7 @@ Partial Public Class PaidFuriMeisaiForm
 
                     ' The branch lookup uses the bank code already stored in column 3 of this row,
                     ' so a bank must be chosen first.
-                    nVal = Me.PaiderNewDataSet.PAIDMEISAI.Rows(iRow).Item(3)
+                    nVal = Val(Me.PaiderNewDataSet.PAIDMEISAI.Rows(iRow).Item(3).ToString)
                     sSName = GetSiten_Kana(nVal, Val(nValue), sKName)
 
                 '2006/07/11 最終更新
