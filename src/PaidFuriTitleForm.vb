@@ -300,7 +300,7 @@ Public Class PaidFuriTitleForm
                     w = cr.RowCount
 
                     .ActiveSheet.Models.Selection.SetSelection( _
-                        p, 0, w, .ActiveSheet.ColumnCount - 1)
+                        p, 0, w, .ActiveSheet.ColumnCount)
                 Next v
             End With
         End If
