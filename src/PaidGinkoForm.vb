@@ -389,9 +389,13 @@ Public Class PaidGinkoForm
         ' Record k of Sheet1 is row k of Sheet2. For example, sheet rows 4 and 5 are record 2.
         FpSpread1_Sheet2.RemoveRows(nRow, 1)
         iRet = FpSpread1_Sheet2.RowCount
+        ' The handler is detached during the relayout so the Changed events it raises do not
+        ' write back into the dataset.
+        datamodel = Nothing
         ' False keeps the RNO values already adjusted by NewRow_Reno instead of resetting them to
         ' the row position.
         Init_MasterLayout(CInt(iRet), False)
+        datamodel = CType(Me.FpSpread1.ActiveSheet.Models.Data, DefaultSheetDataModel)
         ButtonKosin.Enabled = True
     End Sub
 
