@@ -103,14 +103,14 @@ Public Class PaidJisyaForm
         Try
             'ＤＢに反映
             PAIDJISYATableAdapter.Update(Me.PaiderNewDataSet.PAIDJISYA)
-        Catch ex As Exception
-            MsgBox(ex.Message)
-        Finally
             PAIDPASSWORDTableAdapter.DeleteQuery()
             If Me.PaiderNewDataSet.Tables.Contains("PAIDJISYA") Then
                 Me.PaiderNewDataSet.Tables("PAIDJISYA").Clear()
             End If
-
+            ButtonDelete.Enabled = False
+        Catch ex As Exception
+            Me.PaiderNewDataSet.PAIDJISYA.RejectChanges()
+            MsgBox(ex.Message)
         End Try
 
     End Sub
