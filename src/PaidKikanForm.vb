@@ -65,10 +65,16 @@ Public Class PaidKikanForm
 
         Try
             nRowCnt = PaidkikanTableAdapter.Update(PaiderNewDataSet.PAIDKIKAN)
+            ' Saving takes the deleted rows out of the table, so each record's table index is
+            ' renumbered in sheet order.
+            With FpSpread1.ActiveSheet
+                For i As Integer = 0 To PaiderNewDataSet.PAIDKIKAN.Rows.Count - 1
+                    .Cells(i * 2, ENUM_SHEET1.RNO).Value = i
+                Next
+            End With
+            ButtonKosin.Enabled = False
         Catch ex As Exception
             MsgBox(ex.Message)
-        Finally
-            ButtonKosin.Enabled = False
         End Try
 
     End Sub
