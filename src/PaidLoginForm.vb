@@ -7,12 +7,14 @@ Public Class PaidLoginForm
 
     'メインメニューへリンク
     Private Sub ButtonLogin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLogin.Click
+        Dim Denied As Boolean = False
         Try
             If PaiderDS.PAIDPASSWORD.Rows(0).Item("Password").ToString = Password.Text Then
             Else
                 Dim Res As Object
                 Res = MsgBox("パスワードが違います。パスワード設定を行ってください。", MsgBoxStyle.OkCancel)
                 If Res <> vbOK Then
+                    Denied = True
                     Exit Sub
                 End If
             End If
@@ -20,10 +22,12 @@ Public Class PaidLoginForm
         Catch ex As Exception
 
         Finally
-            Me.Visible = False
-            PaidMenuForm.UserIDSet(Val(Me.UserID.Text), Me.Password.Text)
-            PaidMenuForm.ShowDialog()
-            Me.Dispose()
+            If Not Denied Then
+                Me.Visible = False
+                PaidMenuForm.UserIDSet(Val(Me.UserID.Text), Me.Password.Text)
+                PaidMenuForm.ShowDialog()
+                Me.Dispose()
+            End If
         End Try
 
     End Sub
