@@ -260,6 +260,9 @@ Partial Public Class PaidPrintReport
     End Sub
 
     Private Sub HeaderPrint()
+        If gPaiderDS.PAIDHEAD.Rows.Count = 0 Then
+            Exit Sub
+        End If
         With gPaiderDS.PAIDHEAD.Rows(0)
 
             ' A value of 1 marks the batch as unpaid. Any other value prints as paid.
@@ -306,6 +309,9 @@ Partial Public Class PaidPrintReport
             If nPages = 1 Then
                 Me.GFuriKin.Value = .Item("FuriKin")
                 Me.FuriSu.Value = .Item("FuriSu")
+            Else
+                Me.GFuriKin.Value = Nothing
+                Me.FuriSu.Value = Nothing
             End If
 
             ' For example, page 3 of 5 prints as "3/5".
@@ -322,7 +328,11 @@ Partial Public Class PaidPrintReport
 
         ' nPages has already been advanced by PageStart, so nPages - 1 selects this page's slot.
         ' This relies on every row of the page having been fetched before the footer prints.
-        stKei = arSyokei.Item(nPages - 1)
+        If nPages <= arSyokei.Count Then
+            stKei = arSyokei.Item(nPages - 1)
+        Else
+            GokeiClear(stKei)
+        End If
         Me.FuriSu_S.Value = stKei.nKen
         Me.SihaKin_S.Value = stKei.nSihaKin
         Me.KjFurKin_S.Value = stKei.nKjFurKin
