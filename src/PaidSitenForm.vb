@@ -44,6 +44,10 @@ Public Class PaidSitenForm
 
         Try
             iRet = PaidsitenTableAdapter.Update(Me.PaiderNewDataSet.PAIDSITEN)
+            Dim i As Integer
+            For i = 0 To FpSpread1_Sheet2.RowCount - 1
+                FpSpread1.ActiveSheet.Cells(i * 2, 2).Value = i
+            Next i
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -248,26 +252,27 @@ Public Class PaidSitenForm
     End Sub
 
     Private Sub Code_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Code.Validating
-        Dim pos As Integer
+        Dim sName As Object
         Dim iRet As Object
 
         ' Choosing a bank clears and refills PAIDSITEN, dropping unsaved edits, so saving stays
         ' off until the next edit.
         ButtonKosin.Enabled = False
 
-        pos = Code.Items.FindString(Code.Text, -1, 0)
+        sName = GcCombo_FindList(Code, Code.Text, 0, 1)
 
-        ' An unknown code only shows a message. Validation is not cancelled, and the sheet keeps
-        ' its old rows.
-        If pos < 0 Then                       '銀行コードの存在チェック
+        ' Only a code that is listed whole is taken. An unknown code only shows a message, and an
+        ' empty one none, so the form can be left before a bank is chosen. Validation is not
+        ' cancelled, and the sheet keeps its old rows.
+        If sName Is Nothing Then                       '銀行コードの存在チェック
             GinkoName.Text = Nothing
-            MsgBox("銀行コードが未登録です。")
+            If Code.Text <> Nothing Then MsgBox("銀行コードが未登録です。")
             Exit Sub
         End If
         ' Detaching datamodel stops its Changed handler from firing while the sheet is reloaded
         ' and laid out. It is reattached at the end.
         datamodel = Nothing
-        GinkoName.Text = Code.Items(pos).SubItems(1).Value
+        GinkoName.Text = sName
         If PaiderNewDataSet.Tables.Contains("PAIDSITEN") Then PaiderNewDataSet.Tables("PAIDSITEN").Clear()
 
         iRet = PaidsitenTableAdapter.FillBy(Me.PaiderNewDataSet.PAIDSITEN, Val(Code.Text))
