@@ -324,6 +324,8 @@ Public Class PaidTrkMeisaiForm
         '開始行位置を保持
         iRow = FpSpread1.ActiveSheet.ActiveCell.Row.Index
 
+        If FpSpread1_Sheet2.RowCount >= nRowMax Then Exit Sub
+
         'シート1 新規行追加
         FpSpread1_Sheet1.Rows.Add(iRow, 1)
         NewRowIns_Sheet1(iRow)
@@ -910,7 +912,7 @@ Public Class PaidTrkMeisaiForm
             Select Case e.Column
                 Case ENUM_MEISAI.F_NAME
                     '区分と振込先コードに分解
-                    nKubun = CInt(Val(oData.ToString) / 1000000)
+                    nKubun = CInt(Fix(Val(oData.ToString) / 1000000))
                     nCode = CInt(Val(oData.ToString) - nKubun * 1000000)
                     iNCol = ENUM_MEISAI2.F_CODE
                     .Cells(e.Row, ENUM_MEISAI.F_CODE).Value = nCode.ToString
@@ -1057,11 +1059,16 @@ Public Class PaidTrkMeisaiForm
         With PaiderNewDataSet.PAIDTRKMEISAI
             ' The copy runs top-down, moving columns 2 onward of each following record up one
             ' place, starting at nVal. The last record then duplicates its neighbour until the
-            ' caller removes it. Grid row order is taken to match table record order.
+            ' caller removes it. Grid row order is taken to match the order of the table's
+            ' undeleted records.
+            Dim oRows As New System.Collections.Generic.List(Of DataRow)
+            For Each oRow As DataRow In .Rows
+                If oRow.RowState <> DataRowState.Deleted Then oRows.Add(oRow)
+            Next
             For iRows = nVal To FpSpread1_Sheet2.RowCount - 2
                 For iCols = 2 To .Columns.Count - 1
                     Try
-                        .Rows(iRows).Item(iCols) = .Rows(iRows + 1).Item(iCols)
+                        oRows(iRows).Item(iCols) = oRows(iRows + 1).Item(iCols)
                     Catch ex As Exception
                         MsgBox(ex.Message)
                     End Try
