@@ -96,16 +96,16 @@ Public Class PaidTrkTitleForm
 
         Try
             H_AdTr.DeleteQuery(nKey)
-        Catch ex As Exception
-            MsgBox(ex.Message)
-        Finally
-            ' The detail lines are deleted and the list redrawn even when the header delete
-            ' throws, because these steps run in Finally.
             Try
                 M_AdTr.DeleteQuery(nKey)
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            ' The detail lines are deleted only after the header delete succeeds; the list is
+            ' redrawn even when a delete throws, because these steps run in Finally.
 
             Call PaidHead_Style(FpSpread1, FpSpread1_Sheet1)
             Call Head_Style()
@@ -186,7 +186,7 @@ Public Class PaidTrkTitleForm
 
                     selectioncount = cr.RowCount
 
-                    .ActiveSheet.Models.Selection.SetSelection(selectionrow, 0, selectioncount, .ActiveSheet.ColumnCount - 1)
+                    .ActiveSheet.Models.Selection.SetSelection(selectionrow, 0, selectioncount, .ActiveSheet.ColumnCount)
 
                 Next row
             End With
