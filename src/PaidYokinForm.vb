@@ -59,6 +59,7 @@ Public Class PaidYokinForm
     Private Sub ButtonKosin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonKosin.Click
         Dim uRet As Object
         Dim nRet As Integer
+        Dim nRows As Integer
 
         uRet = MsgBox("更新しますか？", MsgBoxStyle.OkCancel)
 
@@ -67,6 +68,10 @@ Public Class PaidYokinForm
         End If
         Try 'Catch文でエラーが発生した時の処理を指定できる。
             nRet = Me.PaidyokinTableAdapter.Update(Me.PaiderNewDataSet.PAIDYOKIN)
+            ' 行インデックスを再設定
+            For nRows = 0 To Me.FpSpread1_Sheet2.RowCount - 1
+                Me.FpSpread1.ActiveSheet.Cells(nRows * 2, ENUM_SHEET1.RNO).Value = nRows
+            Next
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
@@ -277,7 +282,9 @@ Public Class PaidYokinForm
         nRecordMax = Me.FpSpread1_Sheet2.RowCount
 
         ' False keeps the RNO values already in the grid rather than renumbering them from zero.
+        datamodel = Nothing
         Call Init_MasterLayout(nRecordMax, False)
+        datamodel = CType(Me.FpSpread1.ActiveSheet.Models.Data, FarPoint.Win.Spread.Model.DefaultSheetDataModel)
 
         Me.ButtonKosin.Enabled = True
 
