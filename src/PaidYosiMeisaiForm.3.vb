@@ -95,7 +95,7 @@ Partial Public Class PaidYosiMeisaiForm
         End Select
         Try
             'データ更新
-            If objVal = Nothing Then objVal = Convert.DBNull
+            If objVal Is Nothing OrElse objVal.ToString = "" Then objVal = Convert.DBNull
             'データ更新
             PaiderNewDataSet.PAIDYOSIMEISAI.Rows(irow).Item(icol) = objVal
         Catch ex As Exception
@@ -474,9 +474,9 @@ Partial Public Class PaidYosiMeisaiForm
 
         With FpSpread1_Sheet1
             ' iEnd decides whether the last grid row is skipped. Example: ROW_MAX 10 and 6 rows
-            ' renumbers rows 0 to 4 as 1 to 5 and skips the "◆" row. With 9 rows, all rows are
-            ' renumbered.
-            If FpSpread1_Sheet1.RowCount = ROW_MAX - 1 Then
+            ' renumbers rows 0 to 4 as 1 to 5 and skips the "◆" row. With 10 items there is no "◆"
+            ' row, and all rows are renumbered.
+            If FpSpread1_Sheet2.RowCount >= ROW_MAX Then
                 iEnd = 1
             Else
                 iEnd = 2
