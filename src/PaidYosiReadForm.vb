@@ -56,6 +56,7 @@ Public Class PaidYosiReadForm
 
         ' e.Row is used directly as an index into PAIDYOSIHEAD, so sheet rows must stay in table
         ' order and never be sorted.
+        If e.ColumnHeader OrElse e.Row < 0 OrElse e.Row >= PaiderDS.PAIDYOSIHEAD.Rows.Count Then Exit Sub
         Call MeisaiCreate(e.Row)
 
         ' Closes even when the template has no detail lines.

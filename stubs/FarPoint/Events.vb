@@ -135,10 +135,13 @@ Namespace FarPoint.Win.Spread
 
         Public ReadOnly Property Row As Integer
         Public ReadOnly Property Column As Integer
+        ''' <summary>True when the click was on a column header cell, Row then being the header's row.</summary>
+        Public ReadOnly Property ColumnHeader As Boolean
 
-        Public Sub New(ByVal row As Integer, ByVal column As Integer)
+        Public Sub New(ByVal row As Integer, ByVal column As Integer, Optional ByVal columnHeader As Boolean = False)
             Me.Row = row
             Me.Column = column
+            Me.ColumnHeader = columnHeader
         End Sub
     End Class
 

@@ -777,6 +777,7 @@ Namespace FarPoint.Win.Spread
                         RaiseEvent SelectionChanged(Me, New SelectionChangedEventArgs(Me))
                         MoveActive(s.TopRow, column)
                     End If
+                    If e.Clicks >= 2 Then RaiseEvent CellDoubleClick(Me, New CellClickEventArgs(row, column, True))
             End Select
         End Sub
 
