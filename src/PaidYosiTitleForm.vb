@@ -168,15 +168,18 @@ Public Class PaidYosiTitleForm
         Try
             Ret = adptPAIDYOSIHEAD.DeleteQuery(i)
         Catch ex As Exception
+            Ret = -1
             MsgBox(ex.Message)
         Finally
             '------------------------------------------------------------------------
             'トリガーを設定している為、明細テーブルからのレコード削除は必要ない
             '------------------------------------------------------------------------
             Try
-                ' This runs in Finally, so the detail delete is attempted even when the header
+                ' This runs in Finally, but the detail delete is skipped when the header
                 ' delete threw.
-                Ret = adptPAIDYOSIMEI.DeleteQuery(i)
+                If Ret >= 0 Then
+                    Ret = adptPAIDYOSIMEI.DeleteQuery(i)
+                End If
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -259,7 +262,7 @@ Public Class PaidYosiTitleForm
                         nRowIndex = .ActiveSheet.RowCount - 1
                     End If
                     nRowCnt = cr.RowCount
-                    .ActiveSheet.Models.Selection.SetSelection(nRowIndex, 0, nRowCnt, .ActiveSheet.ColumnCount - 1)
+                    .ActiveSheet.Models.Selection.SetSelection(nRowIndex, 0, nRowCnt, .ActiveSheet.ColumnCount)
                 Next i
 
             End With
