@@ -58,12 +58,14 @@ Public Class PaidGinkoForm
         Try
             Dim state As Object = PaiderNewDataSet.PAIDGINKO.Rows(0).RowState
             retValue = PaidGinkoTableAdapter.Update(Me.PaiderNewDataSet.PAIDGINKO)
+            ' Saving takes the deleted rows out of the table, so each record's table index is
+            ' renumbered in sheet order.
+            For nRow As Integer = 0 To FpSpread1_Sheet2.RowCount - 1
+                FpSpread1.ActiveSheet.Cells(nRow * 2, ENUM_SHEET1.RNO).Value = nRow
+            Next
+            ButtonKosin.Enabled = False
         Catch oExcept As Exception
             MsgBox(oExcept.Message)
-        Finally
-            ' The button is disabled whether or not the update succeeded. It is enabled again only
-            ' by the next edit or deletion.
-            ButtonKosin.Enabled = False
         End Try
     End Sub
 

@@ -48,13 +48,9 @@ Public Class PaidSitenForm
             For i = 0 To FpSpread1_Sheet2.RowCount - 1
                 FpSpread1.ActiveSheet.Cells(i * 2, 2).Value = i
             Next i
-
+            ButtonKosin.Enabled = False
         Catch ex As Exception
             MsgBox(ex.Message)
-        Finally
-            ' The button is disabled even when Update fails, so another edit is needed before
-            ' retrying.
-            ButtonKosin.Enabled = False
         End Try
 
     End Sub

@@ -72,12 +72,9 @@ Public Class PaidYokinForm
             For nRows = 0 To Me.FpSpread1_Sheet2.RowCount - 1
                 Me.FpSpread1.ActiveSheet.Cells(nRows * 2, ENUM_SHEET1.RNO).Value = nRows
             Next
+            Me.ButtonKosin.Enabled = False
         Catch ex As Exception
             MsgBox(ex.Message)
-        Finally
-            ' The button is disabled even when Update fails; any later edit or delete enables it
-            ' again.
-            Me.ButtonKosin.Enabled = False
         End Try
     End Sub
 
