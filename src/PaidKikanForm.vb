@@ -263,8 +263,11 @@ Public Class PaidKikanForm
 
         Dim nDelCnt = FpSpread1_Sheet2.RowCount
 
-        ' False keeps the existing table indexes, which NewRow_Reno has already adjusted.
+        ' False keeps the existing table indexes, which NewRow_Reno has already adjusted. The
+        ' handler is detached so the relayout is not written back into the dataset.
+        datamodel = Nothing
         Init_MasterLayout(nDelCnt, False)
+        datamodel = FpSpread1.ActiveSheet.Models.Data
 
         ButtonKosin.Enabled = True
 

@@ -209,8 +209,11 @@ Public Class PaidSitenForm
         FpSpread1_Sheet2.RemoveRows(iRow, 1)
 
         LastCount = FpSpread1_Sheet2.RowCount
-        ' bRet False keeps the existing RNO values that NewRow_Reno already adjusted.
+        ' bRet False keeps the existing RNO values that NewRow_Reno already adjusted. The handler
+        ' is detached so the relayout is not written back into the dataset.
+        datamodel = Nothing
         Call Init_MasterLayout(LastCount, False)
+        datamodel = FpSpread1.ActiveSheet.Models.Data
         ButtonKosin.Enabled = True
     End Sub
 
