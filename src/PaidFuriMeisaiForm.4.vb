@@ -275,10 +275,8 @@ Partial Public Class PaidFuriMeisaiForm
                     nCel2 = 17
                     nCel3 = 18
                     ' The combo value packs kubun and code as kubun * 1000000 + code, so 2000123
-                    ' gives kubun 2 and code 123. Storing the quotient in an Integer rounds
-                    ' instead of truncating, so this split holds only while the code part stays
-                    ' below 500000.
-                    nRowDiv = Val(nValue.ToString) / 1000000
+                    ' gives kubun 2 and code 123.
+                    nRowDiv = Fix(Val(nValue.ToString) / 1000000)
                     nVal = Val(nValue.ToString) - (nRowDiv * 1000000)
 
                     '口座名カナの取得
