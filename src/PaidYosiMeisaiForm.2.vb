@@ -283,6 +283,9 @@ Partial Public Class PaidYosiMeisaiForm
         Dim nSubGyo As Integer
 
         nGyo = FpSpread1.ActiveSheet.ActiveCell.Row.Index
+
+        If FpSpread1_Sheet2.RowCount >= ROW_MAX Then Exit Sub
+
         '行挿入
         FpSpread1_Sheet1.Rows.Add(nGyo, 1)
         Call NewRowIns_Sheet1(nGyo)
