@@ -80,6 +80,7 @@ Public Class PaidFuriTitleForm
 
     Private Sub FpSpread1_CellDoubleClick(ByVal sender As System.Object, ByVal e As FarPoint.Win.Spread.CellClickEventArgs) Handles FpSpread1.CellDoubleClick
         '****ダブルクリック処理*****
+        If e.ColumnHeader Then Exit Sub
         nHeadBan = FpSpread1_Sheet1.Cells(e.Row, ENUM_MEISAI.BAN).Value
         Me.Visible = False
         PaidFuriMeisaiForm.ShowDialog()

@@ -98,6 +98,7 @@ Public Class PaidSihaReadForm
     ''' </summary>
     Private Sub FpSpread1_CellDoubleClick(ByVal sender As Object, ByVal e As FarPoint.Win.Spread.CellClickEventArgs) Handles FpSpread1.CellDoubleClick
 
+        If e.ColumnHeader Then Exit Sub
         Call MeisaiCreate(e.Row)
 
         Me.Close()

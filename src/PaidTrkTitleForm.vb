@@ -58,6 +58,7 @@ Public Class PaidTrkTitleForm
     End Sub
 
     Private Sub FpSpread1_CellDoubleClick(ByVal sender As Object, ByVal e As FarPoint.Win.Spread.CellClickEventArgs) Handles FpSpread1.CellDoubleClick
+        If e.ColumnHeader Then Exit Sub
         nHeadBan = FpSpread1_Sheet1.Cells(e.Row, ENUM_MEISAI.BAN).Value()
         Me.Visible = False
         PaidTrkMeisaiForm.ShowDialog()

@@ -95,6 +95,7 @@ Public Class PaidYosiTitleForm
     ''' <remarks></remarks>
     Private Sub FpSpread1_CellDoubleClick(ByVal sender As Object, ByVal e As FarPoint.Win.Spread.CellClickEventArgs) Handles FpSpread1.CellDoubleClick
         ' The row's layout code goes into nHeadBan for the detail form. New entry uses 0 instead.
+        If e.ColumnHeader Then Exit Sub
         nHeadBan = FpSpread1_Sheet1.Cells(e.Row, ENUM_MEISAI.BAN).Value
         Me.Visible = False
         ' ShowDialog blocks, so this form stays hidden until the detail form closes.
