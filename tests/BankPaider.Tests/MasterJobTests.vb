@@ -71,6 +71,19 @@ Public Class MasterJobTests
         Return String.Join("|", r)
     End Function
 
+    ' Deletes the first record and saves; the save takes the deleted row out of the table, and an edit of
+    ' the next record (its lower row) after it still reaches that record's row when saved again.
+    Private Shared Sub EditAfterASave(ByVal spread As FarPoint.Win.Spread.FpSpread, ByVal delete As ToolStripMenuItem, ByVal save As Button, ByVal text As String)
+        spread.ActiveSheet.SetActiveCell(0, 1)
+        delete.PerformClick()
+        Using d As New Dialogs(DialogResult.OK, DialogResult.OK)
+            save.PerformClick()
+            spread.ActiveSheet.Cells(1, 1).Text = text
+            save.PerformClick()
+            Assert.Equal({"更新しますか？", "更新しますか？"}, d.Messages)
+        End Using
+    End Sub
+
     Private Shared Function Rows(ByVal sql As String) As String
         Dim r As New List(Of String)
         Using cn As New System.Data.SqlClient.SqlConnection(BankPaider.My.MySettings.Default.PaiderNewConnectionString)
@@ -137,12 +150,15 @@ Public Class MasterJobTests
             s.Cells(3, 1).Text = "dd"
             s.Cells(5, 1).Text = "ee"
             TypeRecord(s, {"6", "F"}, {Nothing, "f"})
-            Using d As New Dialogs(DialogResult.OK)
+            ' The save takes the deleted rows out of the table; an edit after it still reaches its own row.
+            Using d As New Dialogs(DialogResult.OK, DialogResult.OK)
                 f.ButtonKosin.PerformClick()
-                Assert.Equal({"更新しますか？"}, d.Messages)
+                s.Cells(7, 1).Text = "ff"
+                f.ButtonKosin.PerformClick()
+                Assert.Equal({"更新しますか？", "更新しますか？"}, d.Messages)
             End Using
         End Using
-        Assert.Equal("2,BB,b|4,D,dd|5,E,ee|6,F,f", Rows("SELECT Code, Kana, Name FROM PAIDGINKO ORDER BY Code"))
+        Assert.Equal("2,BB,b|4,D,dd|5,E,ee|6,F,ff", Rows("SELECT Code, Kana, Name FROM PAIDGINKO ORDER BY Code"))
     End Sub
 
     ' Leaving a record without a code is refused; at 99 kinds the ◆ pair becomes the last record.
@@ -374,6 +390,15 @@ Public Class MasterJobTests
             tori.ButtonKosin.PerformClick()
             Assert.Equal({"更新しますか？", "更新しますか？", limit, limit}, d.Messages)
         End Using
+        ' A payee already stored is still edited and saved.
+        furi.Code.Text = "1"
+        Validate(furi.Code)
+        Fill(furi.TName, "b")
+        Using d As New Dialogs(DialogResult.OK)
+            furi.ButtonKosin.PerformClick()
+            Assert.Equal({"更新しますか？"}, d.Messages)
+        End Using
+        Assert.Equal("b", CStr(Db.Exec("SELECT Name FROM PAIDFURI WHERE Kubun = 1 AND Code = 1")))
         furi.Hide()
         tori.Hide()
     End Sub
@@ -391,6 +416,7 @@ Public Class MasterJobTests
                 f.ButtonDelete.PerformClick()
                 Assert.Equal({"削除しますか？"}, d.Messages)
             End Using
+            Assert.False(f.ButtonDelete.Enabled)
         End Using
         Assert.Equal({0, 0}, {CInt(Db.Exec("SELECT COUNT(*) FROM PAIDJISYA")), CInt(Db.Exec("SELECT COUNT(*) FROM PAIDPASSWORD"))})
     End Sub
@@ -399,6 +425,7 @@ Public Class MasterJobTests
     Sub BranchesOfTheChosenBankAreSavedAndShownBack()
         Db.Exec("INSERT INTO PAIDGINKO (Code, Kana, Name) VALUES (1, 'ﾐｽﾞﾎ', 'みずほ銀行')")
         Db.Exec("INSERT INTO PAIDGINKO (Code, Kana, Name) VALUES (5, 'ﾐﾂﾋﾞｼ', '三菱銀行')")
+        Db.Exec("INSERT INTO PAIDGINKO (Code, Kana, Name) VALUES (770, 'ﾅﾅﾅﾅ', '七七〇銀行')")   ' begins with the unknown 77
         Db.Exec("INSERT INTO PAIDSITEN (BkCode, Code, Kana, Name) VALUES (5, 1, 'ﾎﾝﾃﾝ', '本店')")
         Using f As New BankPaider.PaidSitenForm
             f.Show()
@@ -423,6 +450,7 @@ Public Class MasterJobTests
             f.Code.Text = "1"
             Validate(f.Code)
             Assert.Equal("1:20/,ｼﾌﾞﾔ/渋谷中央|2:30/,ｼﾝｼﾞｭｸ/新宿|◆:/,/", Shown(f.FpSpread1_Sheet1))
+            EditAfterASave(f.FpSpread1, f.SpreadRowDelete, f.ButtonKosin, "新宿西口")
             f.Code.Text = "77"
             Using d As New Dialogs(DialogResult.OK)
                 Validate(f.Code)
@@ -430,6 +458,7 @@ Public Class MasterJobTests
             End Using
             Assert.Equal("", f.GinkoName.Text)
         End Using
+        Assert.Equal("30,新宿西口", Rows("SELECT Code, Name FROM PAIDSITEN WHERE BkCode = 1"))
     End Sub
 
     <Fact>
@@ -452,7 +481,9 @@ Public Class MasterJobTests
         Using f As New BankPaider.PaidKikanForm
             f.Show()
             Assert.Equal("1:1/,ｷﾞﾝｺｳ/銀行,ｷﾞﾝｺｳ/銀行,銀行/|2:2/,ｼﾝｷﾝ/信用金庫,ｼﾝｷﾝ/しんきん,信用金庫/|◆:/,/,/,/", Shown(f.FpSpread1_Sheet1))
+            EditAfterASave(f.FpSpread1, f.SpreadRowDelete, f.ButtonKosin, "信金")
         End Using
+        Assert.Equal("2,信金", Rows("SELECT Code, Name FROM PAIDKIKAN"))
     End Sub
 
     <Fact>
@@ -475,6 +506,8 @@ Public Class MasterJobTests
         Using f As New BankPaider.PaidYokinForm
             f.Show()
             Assert.Equal("1:1/,ﾌﾂｳ/普通預金口座,ﾌﾂｳ/普通,普通/|2:4/,ﾁｮﾁｸ/貯蓄預金,ﾁｮﾁｸ/貯蓄,貯蓄/|◆:/,/,/,/", Shown(f.FpSpread1_Sheet1))
+            EditAfterASave(f.FpSpread1, f.SpreadRowDelete, f.ButtonKosin, "貯蓄預金口座")
         End Using
+        Assert.Equal("4,貯蓄預金口座", Rows("SELECT Code, Name FROM PAIDYOKIN"))
     End Sub
 End Class

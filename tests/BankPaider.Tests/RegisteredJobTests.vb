@@ -140,4 +140,32 @@ Public Class RegisteredJobTests
         Assert.Equal("一般", CStr(Db.Exec("SELECT SbName FROM PAIDTRKHEAD WHERE Code = 6 AND SbCode = 1")))
         t.Close()
     End Sub
+
+    ' A saved line deleted, a line added, then another line deleted: the added line is kept with its data.
+    <Fact>
+    Sub ALineAddedAfterASavedLineWasDeletedIsKeptByTheNextDelete()
+        Db.Exec("INSERT INTO PAIDTRKHEAD (Code, TbCode, SbCode, SbName, BtCode, BtName, YosiName) VALUES (1, 1, 1, '一般', 1, 'FAX', '月末払い')")
+        Db.Exec("INSERT INTO PAIDTRKMEISAI (Code, Gyo, G_Code, F_Kubun, F_Code) VALUES (1, 1, 10, 1, 1), (1, 2, 20, 1, 2), (1, 3, 30, 1, 3)")
+        Dim t = Instance(Of PaidTrkTitleForm)()
+        t.Show()
+        Using d As New Dialogs(New Action(Of Form)(
+            Sub(f)
+                Dim m = CType(f, PaidTrkMeisaiForm)
+                m.FpSpread1.ActiveSheet.SetActiveCell(1, 1)
+                m.SpreadRowDelete.PerformClick()
+                LayoutJobTests.Cell(m.FpSpread1, 2, 0, "40")
+                LayoutJobTests.Cell(m.FpSpread1, 2, 1, "振込先4")
+                m.FpSpread1.ActiveSheet.SetActiveCell(0, 1)
+                m.SpreadRowDelete.PerformClick()
+                m.ButtonKosin.PerformClick()
+                m.ButtonMenu.PerformClick()
+            End Sub), DialogResult.OK)
+            RaiseGrid(t.FpSpread1, "CellDoubleClick", New FarPoint.Win.Spread.CellClickEventArgs(0, 0))
+            Assert.Equal({"更新しますか？"}, d.Messages)
+        End Using
+        Assert.Equal("1,2", Lines("Gyo"))
+        Assert.Equal("30,40", Lines("G_Code"))
+        Assert.Equal("3,4", Lines("F_Code"))
+        t.Close()
+    End Sub
 End Class

@@ -59,6 +59,15 @@ Public Class StartTests
         f.UserID.Text = "1"
         Ui.Raise(f.UserID, "Validated")
         f.Password.Text = "wrong"
+        ' Cancel on the warning stays at the login form.
+        Dim opened As Boolean
+        Using d As New Dialogs(DialogResult.Cancel, New Action(Of Form)(Sub(m)
+                                                                              opened = True
+                                                                              m.Close()
+                                                                          End Sub))
+            f.ButtonLogin.PerformClick()
+        End Using
+        Assert.False(opened)
         Using d As New Dialogs(DialogResult.OK, New Action(Of Form)(
             Sub(m)
                 Dim menu = CType(m, BankPaider.PaidMenuForm)

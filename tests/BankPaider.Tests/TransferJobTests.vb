@@ -262,6 +262,44 @@ Public Class TransferJobTests
         Assert.Equal(2, IO.Directory.GetFiles(PrinterDir).Length)
     End Sub
 
+    ' Two lines a sheet: each sheet shows the subtotal of its own lines (頁計金額), and an item kept for the
+    ' last page (合計金額) shows on each sheet, the last page of its own letter.
+    <Fact>
+    Sub EachFaxSheetShowsItsOwnSubtotalAndTotal()
+        FaxLayout(2)
+        Db.Exec("UPDATE PAIDYOSIMEISAI SET PageKubn = 2 WHERE I_Code = 2110")
+        Db.Exec("INSERT INTO PAIDYOSIMEISAI (Code, Gyo, YosiLayoutKbn, I_Code, Cl_Colps, Ws_Top, Ws_Left, Ws_Height, Ws_Width, Rp_Kaisu, Rp_Kan, " &
+                "Fn_Name, Fn_Size, Allign, PageKubn, WakuKbn, VertAllign) VALUES (1, 5, 1, 5040, 0, 20, 150, 6, 50, 1, 0, 'ＭＳ ゴシック', 10, 1, 1, 2, 1)")
+        Dim sheets As New List(Of String)
+        Using d As New Dialogs(NewFromList, New Action(Of Form)(
+            Sub(f)
+                Dim m = CType(f, PaidFuriMeisaiForm)
+                NewHeader(m, "FAX")
+                ThreeLines(m)
+                m.ButtonKosin.PerformClick()
+                m.ButtonFaxSend.PerformClick()
+                m.ButtonMenu.PerformClick()
+            End Sub), New Action(Of Form)(
+            Sub(f)
+                Dim fx = ReportReady(f)
+                Dim rpt = CType(GetType(PaidFaxARForm).GetField("rpt", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(fx), PaidFaxPrintReport)
+                Dim shown = Function(p As DataDynamics.ActiveReports.Document.Page, name As String) String.Concat(p.Items.Where(Function(i) i.ControlName = name).Select(Function(i) i.Text))
+                sheets.AddRange(rpt.Document.Pages.Select(Function(p) shown(p, "PAID500001") & "/" & shown(p, "PAID200001")))
+                fx.ButtonSend.PerformClick()
+                fx.ButtonEnd.PerformClick()
+            End Sub))
+            Instance(Of PaidFuriTitleForm)().ShowDialog()
+        End Using
+        Assert.Equal({"24580/24580", "49265/49265"}, sheets)
+    End Sub
+
+    ' A fixed-width field of the FD file is cut before a double-byte character that would not fit, and padded.
+    <Fact>
+    Sub AFixedFieldEndsBeforeADoubleByteCharacterThatWouldNotFit()
+        Assert.Equal("ｱ ", PaidFixString("ｱ漢", 2))
+        Assert.Equal("ｱ漢 ", PaidFixString("ｱ漢", 4))
+    End Sub
+
     ' 支払番号 shows the number that the form gives a new request, so leaving it keeps it; 媒体 FD sets
     ' 登録 in code. The names picked or set are saved and listed with their codes, also for the next
     ' request of the run.
