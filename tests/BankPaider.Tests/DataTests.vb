@@ -24,7 +24,7 @@ Public Class DataTests
         Return table.Rows.Cast(Of DataRow).Select(Function(r) CInt(r(name))).ToArray()
     End Function
 
-    ' Issue "SQL Server stand-in and schema": PaiderToriDS's own adapter keeps kana and kanji in varchar columns
+    ' PaiderToriDS's own adapter keeps kana and kanji in varchar columns
     ' and finds a row by its original values, so a row changed behind its back is not overwritten.
     <Fact>
     Sub TheToriAdapterSavesJapaneseRowsAndRefusesARowChangedBehindItsBack()

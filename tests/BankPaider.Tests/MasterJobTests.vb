@@ -272,7 +272,7 @@ Public Class MasterJobTests
         Db.Exec("INSERT INTO PAIDSITEN (BkCode, Code, Kana, Name) VALUES (5, 200, 'ｼﾌﾞﾔ', '渋谷')")
         Db.Exec("INSERT INTO PAIDSITEN (BkCode, Code, Kana, Name) VALUES (5, 300, 'ｼﾝｼﾞｭｸ', '新宿')")
         Db.Exec("INSERT INTO PAIDYOKIN (Code, Kana, Name, RName) VALUES (1, 'ﾌﾂｳ', '普通預金', '普通')")
-        ' Hidden, not closed: Mono validates every field on Close and Dispose (being mended elsewhere).
+        ' Hidden, not closed: Mono validates every field on Close and Dispose.
         Dim f As New BankPaider.PaidFuriForm
         f.Show()
         Validate(f.Code)
@@ -333,7 +333,7 @@ Public Class MasterJobTests
         Db.Exec("INSERT INTO PAIDGINKO (Code, Kana, Name) VALUES (5, 'ﾐﾂﾋﾞｼ', '三菱銀行')")
         Db.Exec("INSERT INTO PAIDSITEN (BkCode, Code, Kana, Name) VALUES (5, 200, 'ｼﾌﾞﾔ', '渋谷')")
         Db.Exec("INSERT INTO PAIDYOKIN (Code, Kana, Name, RName) VALUES (1, 'ﾌﾂｳ', '普通預金', '普通')")
-        ' Hidden, not closed: Mono validates every field on Close and Dispose (being mended elsewhere).
+        ' Hidden, not closed: Mono validates every field on Close and Dispose.
         Dim f As New BankPaider.PaidToriForm
         f.Show()
         Validate(f.Code)
