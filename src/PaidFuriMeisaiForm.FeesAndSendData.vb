@@ -227,10 +227,10 @@ Partial Public Class PaidFuriMeisaiForm
     Private Sub GetGoukeiInf()
         Dim i As Integer, nSu As Integer
         ' These sums are Integer, so a total past Integer.MaxValue raises OverflowException.
-        Dim nKen As Integer, nJKin As Integer, nSKin As Integer, nFurKin As Integer
+        Dim nFuriKin As Integer, nKjFurKin As Integer, nSKin As Integer, nSihFurKin As Integer
         Dim nSort As Integer
 
-        nKen = 0
+        nFuriKin = 0
         nSu = 0
         With FpSpread1_Sheet1
             ' Each detail spans two grid rows, so only even rows are read. Rows headed by ◆ or by
@@ -238,20 +238,20 @@ Partial Public Class PaidFuriMeisaiForm
             For i = 0 To .Rows.Count - 1 Step 2
                 If .RowHeader.Cells(i, 0).Text = "◆" Or Val(.RowHeader.Cells(i, 0).Text) = 0 Then
                 Else
-                    nKen = nKen + .Cells(i, 8).Value    '件数
-                    nJKin = nJKin + .Cells(i, 7).Value '実金額
+                    nFuriKin = nFuriKin + .Cells(i, 8).Value    '振込金額
+                    nKjFurKin = nKjFurKin + .Cells(i, 7).Value '控除振込料
                     nSKin = nSKin + .Cells(i, 6).Value '請求額
-                    nFurKin = nFurKin + .Cells(i, 9).Value    '振込額
+                    nSihFurKin = nSihFurKin + .Cells(i, 9).Value    '支払振込料
                     nSu = nSu + 1
                 End If
             Next i
         End With
 
         SheetView1.SetValue(0, 1, nSKin)
-        SheetView1.SetValue(0, 2, nJKin)
-        SheetView1.SetValue(0, 3, nKen)
-        SheetView1.SetValue(0, 4, nFurKin)
-        FuriKin.Value = nKen
+        SheetView1.SetValue(0, 2, nKjFurKin)
+        SheetView1.SetValue(0, 3, nFuriKin)
+        SheetView1.SetValue(0, 4, nSihFurKin)
+        FuriKin.Value = nFuriKin
         FuriSu.Value = nSu
 
         With Me.PaiderNewDataSet.PAIDHEAD
