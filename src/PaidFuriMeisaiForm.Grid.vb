@@ -341,7 +341,7 @@ Partial Public Class PaidFuriMeisaiForm
         Dim nMeisaiGyo As Integer
         Dim dPre As Object, dPost As Object
 
-        If e.Column = 14 Or e.Column < 0 Then Exit Sub
+        If e.Column = ENUM_MEISAI.RNO Or e.Column < 0 Then Exit Sub
         Call SpreadGyoTuika(e)
 
         '変更されたデータを取得する
@@ -351,9 +351,9 @@ Partial Public Class PaidFuriMeisaiForm
         ' An odd row is the lower line of a detail, so its PAIDMEISAI index is read from the row
         ' above.
         If e.Row Mod 2 = 0 Then
-            nMeisaiGyo = datamodel.GetValue(e.Row, 14)
+            nMeisaiGyo = datamodel.GetValue(e.Row, ENUM_MEISAI.RNO)
         Else
-            nMeisaiGyo = datamodel.GetValue(e.Row - 1, 14)
+            nMeisaiGyo = datamodel.GetValue(e.Row - 1, ENUM_MEISAI.RNO)
         End If
 
         ' Grid columns map to PAIDMEISAI columns in the same way Init_MasterLayout reads them
@@ -556,7 +556,7 @@ Partial Public Class PaidFuriMeisaiForm
 
             If bRet = True Then
                 ' Records detail i's PAIDMEISAI row index on its even row.
-                sample.Cells(i * 2, 14).Value = i 'SHEET1のはじめの行
+                sample.Cells(i * 2, ENUM_MEISAI.RNO).Value = i 'SHEET1のはじめの行
             End If
 
             If Not i = iRet Then    '最終行（空行）を表示しない
@@ -697,7 +697,7 @@ Partial Public Class PaidFuriMeisaiForm
 
         '新規行の場合は削除行数から探す
         If DeleteGyoReject(PaiderNewDataSet.PAIDMEISAI, nMeisaiGyo) = True Then
-            FpSpread1.ActiveSheet.Cells(Fix(nGyoNo / 2) * 2, 14).Value = nMeisaiGyo
+            FpSpread1.ActiveSheet.Cells(Fix(nGyoNo / 2) * 2, ENUM_MEISAI.RNO).Value = nMeisaiGyo
             Exit Sub
         End If
 
@@ -711,7 +711,7 @@ Partial Public Class PaidFuriMeisaiForm
 
             .Tables("PAIDMEISAI").Rows.Add(drs)
             ' The new row was appended, so its index is Count - 1.
-            FpSpread1.ActiveSheet.Cells(Fix(nGyoNo / 2) * 2, 14).Value = .Tables("PAIDMEISAI").Rows.Count - 1
+            FpSpread1.ActiveSheet.Cells(Fix(nGyoNo / 2) * 2, ENUM_MEISAI.RNO).Value = .Tables("PAIDMEISAI").Rows.Count - 1
         End With
 
     End Sub

@@ -454,7 +454,7 @@ Partial Public Class PaidFuriMeisaiForm
             ' Column 14 on the even row of each pair gets the 0-based line index, so sheet row 6
             ' gets 3.
             For i = 0 To .RowCount - 1 Step 2
-                .SetValue(i, 14, Fix(i / 2))
+                .SetValue(i, ENUM_MEISAI.RNO, Fix(i / 2))
             Next i
         End With
 

@@ -129,7 +129,7 @@ Public Class PaidGinkoForm
                 If bRet Then
                     ' RNO holds the record's index in the PAIDGINKO table. It is only written on
                     ' the initial load.
-                    .Cells(i * 2, 3).Value = i
+                    .Cells(i * 2, ENUM_SHEET1.RNO).Value = i
                 End If
                 If i <> iRet Then
                     .RowHeader.Cells(i * 2, 0).Text = CStr(i + 1)
@@ -442,14 +442,14 @@ Public Class PaidGinkoForm
         Dim nRowNo As Integer
         Dim i As Integer
         Dim state As Object
-        i = CInt(datamodel.GetValue(nRow, 3))
+        i = CInt(datamodel.GetValue(nRow, ENUM_SHEET1.RNO))
         state = PaiderNewDataSet.PAIDGINKO.Rows(i).RowState
         If state <> DataRowState.Added Then Exit Sub
         With FpSpread1.ActiveSheet
             nRowMax = .RowCount - 1
             For nRowNo = 0 To nRowMax Step 2
-                If .Cells(nRowNo, 3).Value > i Then
-                    .Cells(nRowNo, 3).Value -= 1
+                If .Cells(nRowNo, ENUM_SHEET1.RNO).Value > i Then
+                    .Cells(nRowNo, ENUM_SHEET1.RNO).Value -= 1
                 End If
             Next
         End With

@@ -157,9 +157,9 @@ Public Class PaidKikanForm
 
         ' The table index is stored only on the top row of each record pair.
         If e.Row Mod 2 = 0 Then
-            nRno = datamodel.GetValue(e.Row, 4)
+            nRno = datamodel.GetValue(e.Row, ENUM_SHEET1.RNO)
         Else
-            nRno = datamodel.GetValue(e.Row - 1, 4)
+            nRno = datamodel.GetValue(e.Row - 1, ENUM_SHEET1.RNO)
         End If
 
         Dim cFld As Integer

@@ -46,7 +46,7 @@ Public Class PaidSitenForm
             iRet = PaidsitenTableAdapter.Update(Me.PaiderNewDataSet.PAIDSITEN)
             Dim i As Integer
             For i = 0 To FpSpread1_Sheet2.RowCount - 1
-                FpSpread1.ActiveSheet.Cells(i * 2, 2).Value = i
+                FpSpread1.ActiveSheet.Cells(i * 2, ENUM_SHEET1.RNO).Value = i
             Next i
             ButtonKosin.Enabled = False
         Catch ex As Exception
@@ -72,14 +72,14 @@ Public Class PaidSitenForm
                 ' RNO is set to the table's row count before the row is added, so it equals the
                 ' new row's index. Example: 3 rows in PAIDSITEN gives RNO 3, then the new row
                 ' takes index 3.
-                FpSpread1.ActiveSheet.Cells(Fix(n / 2) * 2, 2).Value = PaiderNewDataSet.Tables("PAIDSITEN").Rows.Count     'sheet1 Codeカラムに追加
+                FpSpread1.ActiveSheet.Cells(Fix(n / 2) * 2, ENUM_SHEET1.RNO).Value = PaiderNewDataSet.Tables("PAIDSITEN").Rows.Count     'sheet1 Codeカラムに追加
                 Call NewRowAdd_Sheet2()                 'sheet2行追加
                 n = 0
                 Exit Sub
             End If
             If Fix(e.Row / 2) = ROW_MAX - 1 Then        '999行目より上段だけ追加
                 Call NewRowAdd_Sheet1(Fix(e.Row / 2) - 1)
-                FpSpread1.ActiveSheet.Cells(Fix(e.Row / 2) * 2, 2).Value = PaiderNewDataSet.Tables("PAIDSITEN").Rows.Count
+                FpSpread1.ActiveSheet.Cells(Fix(e.Row / 2) * 2, ENUM_SHEET1.RNO).Value = PaiderNewDataSet.Tables("PAIDSITEN").Rows.Count
                 Exit Sub
             End If
         Else
@@ -102,7 +102,7 @@ Public Class PaidSitenForm
                         FpSpread1.ActiveSheet.RowCount += 2
                         If FpSpread1_Sheet2.RowCount = 0 Then
                             Call NewRowAdd_Sheet1(Fix(n / 2))             '追加可能行数に従った行追加
-                            FpSpread1.ActiveSheet.Cells(Fix(n / 2) * 2, 2).Value = PaiderNewDataSet.Tables("PAIDSITEN").Rows.Count        'sheet1 Codeカラムに追加 検索した時
+                            FpSpread1.ActiveSheet.Cells(Fix(n / 2) * 2, ENUM_SHEET1.RNO).Value = PaiderNewDataSet.Tables("PAIDSITEN").Rows.Count        'sheet1 Codeカラムに追加 検索した時
                             Call NewRowAdd_Sheet2()                       'sheet2行追加
                             n = 0                                         'n=0にここで行かないと終わらない、999行目でも
                         End If
@@ -111,7 +111,7 @@ Public Class PaidSitenForm
                     ' At the row limit, the entry pair becomes a data row and no new entry pair is
                     ' added.
                     FpSpread1.ActiveSheet.RowHeader.Cells(Fix(e.Row / 2) * 2, 0).Text = Fix(e.Row / 2) + 1
-                    FpSpread1.ActiveSheet.Cells(Fix(e.Row / 2) * 2, 2).Value = PaiderNewDataSet.Tables("PAIDSITEN").Rows.Count        'sheet1 Codeカラムに追加  １行にした時
+                    FpSpread1.ActiveSheet.Cells(Fix(e.Row / 2) * 2, ENUM_SHEET1.RNO).Value = PaiderNewDataSet.Tables("PAIDSITEN").Rows.Count        'sheet1 Codeカラムに追加  １行にした時
                     Call NewRowAdd_Sheet2()
                 End If
             End If
@@ -312,7 +312,7 @@ Public Class PaidSitenForm
                 If i = ROW_MAX Then Exit For
                 .RowHeader.Cells(i * 2, 0).RowSpan = 2   'RowHeaderのセルをスパンにする
                 If bRet = True Then
-                    .Cells(i * 2, 2).Value = i
+                    .Cells(i * 2, ENUM_SHEET1.RNO).Value = i
                 End If
                 If i <> iRet Then
                     .RowHeader.Cells(i * 2, 0).Text = i + 1                              'Rowheader番号表示
@@ -365,8 +365,8 @@ Public Class PaidSitenForm
         If state <> DataRowState.Added Then Exit Sub
         With FpSpread1.ActiveSheet
             For i = 0 To .RowCount - 1 Step 2
-                If .Cells(i, 2).Value > val Then
-                    .Cells(i, 2).Value -= 1
+                If .Cells(i, ENUM_SHEET1.RNO).Value > val Then
+                    .Cells(i, ENUM_SHEET1.RNO).Value -= 1
                 End If
             Next
         End With

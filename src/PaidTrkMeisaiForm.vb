@@ -554,7 +554,7 @@ Public Class PaidTrkMeisaiForm
                 ' The new row's RNO is the count of detail rows taken before NewRowAdd_Sheet2
                 ' appends one, which is the index the appended row will get. For example, with 3
                 ' rows the RNO is 3.
-                FpSpread1.ActiveSheet.Cells(nTmpRow, 7).Value = PaiderNewDataSet.Tables("PAIDTRKMEISAI").Rows.Count
+                FpSpread1.ActiveSheet.Cells(nTmpRow, ENUM_MEISAI.RNO).Value = PaiderNewDataSet.Tables("PAIDTRKMEISAI").Rows.Count
                 NewRowAdd_Sheet2()
                 nTmpRow = 0
                 Exit Sub
@@ -563,7 +563,7 @@ Public Class PaidTrkMeisaiForm
             '最大行数ではないとき、新規行作成
             If e.Row = nRowMax - 1 Then
                 NewRowAdd_Sheet1(e.Row - 1)
-                FpSpread1.ActiveSheet.Cells(e.Row, 7).Value = PaiderNewDataSet.Tables("PAIDTRKMEISAI").Rows.Count
+                FpSpread1.ActiveSheet.Cells(e.Row, ENUM_MEISAI.RNO).Value = PaiderNewDataSet.Tables("PAIDTRKMEISAI").Rows.Count
                 Exit Sub
             End If
         Else
@@ -586,14 +586,14 @@ Public Class PaidTrkMeisaiForm
                         FpSpread1.ActiveSheet.RowCount += 1
                         If FpSpread1_Sheet2.RowCount = 0 Then
                             NewRowAdd_Sheet1(nTmpRow)
-                            FpSpread1.ActiveSheet.Cells(nTmpRow, 7).Value = PaiderNewDataSet.Tables("PAIDTRKMEISAI").Rows.Count
+                            FpSpread1.ActiveSheet.Cells(nTmpRow, ENUM_MEISAI.RNO).Value = PaiderNewDataSet.Tables("PAIDTRKMEISAI").Rows.Count
                             NewRowAdd_Sheet2()
                             nTmpRow = 0
                         End If
                     End If
                 Else
                     FpSpread1.ActiveSheet.RowHeader.Cells(e.Row, 0).Text = e.Row + 1
-                    FpSpread1.ActiveSheet.Cells(e.Row, 7).Value = PaiderNewDataSet.Tables("PAIDTRKMEISAI").Rows.Count
+                    FpSpread1.ActiveSheet.Cells(e.Row, ENUM_MEISAI.RNO).Value = PaiderNewDataSet.Tables("PAIDTRKMEISAI").Rows.Count
                     NewRowAdd_Sheet2()
                 End If
             End If
@@ -979,7 +979,7 @@ Public Class PaidTrkMeisaiForm
 
         With FpSpread1_Sheet1
             For iRows = 0 To .RowCount - i
-                iNum = .GetValue(iRows, 7)
+                iNum = .GetValue(iRows, ENUM_MEISAI.RNO)
                 Try
                     PaiderNewDataSet.PAIDTRKMEISAI.Rows(iNum).Item(nCol) = iRows + 1
                 Catch ex As Exception

@@ -296,9 +296,9 @@ Partial Public Class PaidYosiMeisaiForm
             ' The new row takes column 14 from the row it pushed down, before the loop below
             ' renumbers rows from nGyo + 1. With values 3, 4, 5 and an insert at row 1, the new
             ' row keeps 4 and the rows after it become 5, 6.
-            .Cells(nGyo, 14).Value = .Cells(nGyo + 1, 14).Value
+            .Cells(nGyo, ENUM_MEISAI.RNO).Value = .Cells(nGyo + 1, ENUM_MEISAI.RNO).Value
 
-            nSubGyo = .Cells(nGyo, 14).Value
+            nSubGyo = .Cells(nGyo, ENUM_MEISAI.RNO).Value
 
         End With
         '第2シート新行追加
@@ -320,7 +320,7 @@ Partial Public Class PaidYosiMeisaiForm
 
         With FpSpread1.ActiveSheet
             For SubLoop = nGyo + 1 To .Rows.Count - 1
-                .Cells(SubLoop, 14).Value = .Cells(SubLoop, 14).Value + 1
+                .Cells(SubLoop, ENUM_MEISAI.RNO).Value = .Cells(SubLoop, ENUM_MEISAI.RNO).Value + 1
             Next
         End With
 

@@ -41,7 +41,7 @@ Partial Public Class PaidYosiMeisaiForm
 
         ' Column 14 holds each grid row's index into PAIDYOSIMEISAI.Rows, so changes to it are
         ' never copied back. A negative column means the change did not come from a single cell.
-        If e.Column = 14 Or e.Column < 0 Then Exit Sub
+        If e.Column = ENUM_MEISAI.RNO Or e.Column < 0 Then Exit Sub
 
         SpreadGyoTuika(e)
 
@@ -50,7 +50,7 @@ Partial Public Class PaidYosiMeisaiForm
         wStrTemp = wsheet.Cells(e.Row, e.Column).Text
         ' The grid row number and the dataset row index can differ after inserts, so the dataset
         ' row is always found through column 14.
-        irow = CInt(datamodel.GetValue(e.Row, 14))
+        irow = CInt(datamodel.GetValue(e.Row, ENUM_MEISAI.RNO))
         ' Maps grid column to dataset column. The order is not linear: grid 11 goes to 16, grid 12
         ' to 13, and grid 13 to 14. Keep this in step with ComboBoxProc and Init_MasterLayout.
         Select Case e.Column
@@ -190,7 +190,7 @@ Partial Public Class PaidYosiMeisaiForm
                 If i = ROW_MAX Then Exit For
                 If bRet = True Then
                     ' When bRet is set, grid row i points at dataset row i.
-                    .Cells(i, 14).Value = i
+                    .Cells(i, ENUM_MEISAI.RNO).Value = i
                 End If
                 If i <> iRet Then
                     .RowHeader.Cells(i, 0).Text = i + 1
@@ -264,7 +264,7 @@ Partial Public Class PaidYosiMeisaiForm
             For i = 0 To iRet
                 If i = ROW_MAX Then Exit For
                 If bRet = True Then
-                    .Cells(i, 14).Value = i
+                    .Cells(i, ENUM_MEISAI.RNO).Value = i
                 End If
                 If i <> iRet Then
                     .RowHeader.Cells(i, 0).Text = i + 1
@@ -324,7 +324,7 @@ Partial Public Class PaidYosiMeisaiForm
         ' pointed at the index left in nDRow instead.
         If DeleteGyoReject(PaiderNewDataSet.PAIDYOSIMEISAI, nDRow) = True Then
             'No Resetに代わりDataset内の行を設定
-            FpSpread1.ActiveSheet.Cells(nRow, 14).Value = nDRow
+            FpSpread1.ActiveSheet.Cells(nRow, ENUM_MEISAI.RNO).Value = nDRow
             Exit Sub
         End If
         With PaiderNewDataSet
@@ -359,7 +359,7 @@ Partial Public Class PaidYosiMeisaiForm
         Dim wStete As Object
 
         'Datasetポインタ設定
-        irow = CInt(datamodel.GetValue(nRow, 14))
+        irow = CInt(datamodel.GetValue(nRow, ENUM_MEISAI.RNO))
         'データの状態確認
         wStete = PaiderNewDataSet.PAIDYOSIMEISAI.Rows(irow).RowState
         ' Only rows that have never been saved (Added) shift the pointers. Loaded rows keep their
@@ -369,11 +369,11 @@ Partial Public Class PaidYosiMeisaiForm
         'データーの置き換え
         With w_sheet
             For i = 0 To .RowCount - 1
-                objVal = .Cells(i, 14).Value
+                objVal = .Cells(i, ENUM_MEISAI.RNO).Value
                 ' Every pointer above irow drops by one, while irow itself stays. Example:
                 ' pointers 0,1,2,3 with irow 1 become 0,1,1,2.
                 If objVal > irow Then
-                    .Cells(i, 14).Value -= 1
+                    .Cells(i, ENUM_MEISAI.RNO).Value -= 1
                 End If
 
             Next i
@@ -484,7 +484,7 @@ Partial Public Class PaidYosiMeisaiForm
             For i = 0 To .RowCount - iEnd
                 '履歴NO,行NO表示
                 'Datasetポインタ設定
-                irow = CInt(.GetValue(i, 14))
+                irow = CInt(.GetValue(i, ENUM_MEISAI.RNO))
                 objVal = i + 1
                 'データ更新
                 Try
@@ -573,7 +573,7 @@ Partial Public Class PaidYosiMeisaiForm
             For i = .RowCount - 1 To nRow Step -1
                 '履歴NO,行NO表示
                 'Datasetポインタ設定
-                irow = CInt(.GetValue(i, 14))
+                irow = CInt(.GetValue(i, ENUM_MEISAI.RNO))
                 objVal = i + 1
                 'データ更新
                 Try
@@ -611,7 +611,7 @@ Partial Public Class PaidYosiMeisaiForm
         ' Copies from the bottom up, so each row is read before the row above it overwrites it.
         ' The last grid row is not a source.
         For i = FpSpread1_Sheet1.RowCount - 2 To nVal Step -1
-            obj = FpSpread1_Sheet1.GetValue(i, 14)
+            obj = FpSpread1_Sheet1.GetValue(i, ENUM_MEISAI.RNO)
             iCol = CInt(obj)
             ' Columns 0 and 1 stay with their own rows; only columns 2 and up move. Example:
             ' pointer 4 copies into dataset row 5, then 3 into 4, and so on down to nVal's row.
