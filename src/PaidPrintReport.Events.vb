@@ -242,9 +242,9 @@ Partial Public Class PaidPrintReport
 
         nDataCnt = gPaiderDS.PAIDMEISAI.Rows.Count
 
-        ' Ceiling of nDataCnt / 12. The literal 12 must stay equal to MAX_ROWCOUNT or the page
-        ' count and the subtotal slots disagree with FetchData.
-        m_Pages = Fix(nDataCnt / 12)
+        ' Ceiling of nDataCnt / MAX_ROWCOUNT, so the page count and the subtotal slots agree with
+        ' FetchData.
+        m_Pages = Fix(nDataCnt / MAX_ROWCOUNT)
         If nDataCnt Mod MAX_ROWCOUNT <> 0 Then
             m_Pages = m_Pages + 1
         End If
