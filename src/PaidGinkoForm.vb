@@ -167,7 +167,7 @@ Public Class PaidGinkoForm
     Private Sub datamodel_Changed(ByVal sender As Object, ByVal e As FarPoint.Win.Spread.Model.SheetDataModelEventArgs) Handles datamodel.Changed
         Static nRowChange_Flag As Integer
         Static nNewSelect_NewRowFlag As Integer
-        Dim nOnload As Integer
+        Dim nRno As Integer
         Dim val As Object
         Dim nCol As Integer
         ' A negative column means a row-level change, such as the RowCount increase below.
@@ -221,9 +221,9 @@ Public Class PaidGinkoForm
         ' RNO is held only on a record's top row, so an edit on the lower row reads it from the
         ' row above.
         If e.Row Mod 2 = 0 Then
-            nOnload = CInt(datamodel.GetValue(e.Row, ENUM_SHEET1.RNO))
+            nRno = CInt(datamodel.GetValue(e.Row, ENUM_SHEET1.RNO))
         Else
-            nOnload = CInt(datamodel.GetValue(e.Row - 1, ENUM_SHEET1.RNO))
+            nRno = CInt(datamodel.GetValue(e.Row - 1, ENUM_SHEET1.RNO))
         End If
         ' Maps the display column to the dataset column. The upper row of NAME is Kana (1), the
         ' lower row is Name (2), and RNAME is Ryaku (3).
@@ -243,7 +243,7 @@ Public Class PaidGinkoForm
         End Select
 
         Try
-            Me.PaiderNewDataSet.PAIDGINKO.Rows(nOnload).Item(nCol) = val
+            Me.PaiderNewDataSet.PAIDGINKO.Rows(nRno).Item(nCol) = val
         Catch oExcept As Exception
             'エラーが起きた場合
             MsgBox(oExcept.Message)

@@ -93,7 +93,7 @@ Public Class PaidYokinForm
         Static nFlg As Integer
         Static nStopFlg As Integer
         Dim nKeyData As Integer
-        Dim nLenght As Integer
+        Dim nRno As Integer
 
         ' カラムの追加時は処理しない
         If e.Column < 0 Then
@@ -159,9 +159,9 @@ Public Class PaidYokinForm
         ' RNO lives only on the even row of a pair. For example, an edit at row 5 reads RNO from
         ' row 4.
         If e.Row Mod 2 = 0 Then
-            nLenght = CInt(Me.datamodel.GetValue(e.Row, ENUM_SHEET1.RNO))
+            nRno = CInt(Me.datamodel.GetValue(e.Row, ENUM_SHEET1.RNO))
         Else
-            nLenght = CInt(Me.datamodel.GetValue(e.Row - 1, ENUM_SHEET1.RNO))
+            nRno = CInt(Me.datamodel.GetValue(e.Row - 1, ENUM_SHEET1.RNO))
         End If
 
         Select Case e.Column
@@ -197,9 +197,9 @@ Public Class PaidYokinForm
 
         Try
 
-            ' nLenght is a position in the PAIDYOKIN table, taken from RNO, and not a grid row;
+            ' nRno is a position in the PAIDYOKIN table, taken from RNO, and not a grid row;
             ' NewRow_Reno keeps these positions in step after a delete.
-            Me.PaiderNewDataSet.PAIDYOKIN.Rows(nLenght).Item(nKeyData) = sName
+            Me.PaiderNewDataSet.PAIDYOKIN.Rows(nRno).Item(nKeyData) = sName
 
         Catch ex As Exception
             MsgBox(ex.Message)
