@@ -219,15 +219,8 @@ Public Class PaidFaxPrintReport
         End If
 
         '最大頁数の取得
-        Dim dt As PaiderNewDataSet.PAIDSENDMEISAIDataTable = gPaiderDS.PAIDSENDMEISAI
-        ' The page count rounds up. Example: 25 rows at 10 per page give 3 pages, and 20 rows give
-        ' 2. It counts the rows of all headers, before the table is split per header.
-        If (dt.Rows.Count Mod nMeisaiCnt) = 0 Then
-            nMaxPage = Fix(dt.Rows.Count / nMeisaiCnt)
-        Else
-            nMaxPage = Fix(dt.Rows.Count / nMeisaiCnt) + 1
-        End If
-        dt = Nothing
+        ' It counts the rows of all headers, before the table is split per header.
+        nMaxPage = GroupMaxPage()
 
         '# 2007/01/23 緊急改修　Start  #
         Call PaidFuriMeisaiForm.SndTotalGet(nGPKei, nGKei, nGKin)
@@ -1644,6 +1637,10 @@ Public Class PaidFaxPrintReport
         End If
     End Sub
 
+    ''' <summary>
+    ''' The pages that the rows PAIDSENDMEISAI holds now take, rounded up. Example: 25 rows at 10
+    ''' per page give 3 pages, and 20 rows give 2.
+    ''' </summary>
     Private Function GroupMaxPage() As Integer
         Dim nRows As Integer = gPaiderDS.PAIDSENDMEISAI.Rows.Count
         If (nRows Mod nMeisaiCnt) = 0 Then
