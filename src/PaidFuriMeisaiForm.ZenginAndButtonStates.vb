@@ -128,30 +128,31 @@ Partial Public Class PaidFuriMeisaiForm
 			HeadMax = HeadAdp.Update(TmpdDS.PAIDHEAD)
 		Catch ex As Exception
 			MsgBox(ex.Message)
+			Exit Sub
 		End Try
 
 		'ヘッダーデータの更新
 		Try
-			' Whether or not either Update raises, the Finally block deletes the unapproved rows
-			' from the source batch and reloads it.
+			' Only when both Updates are stored are the unapproved rows deleted from the source
+			' batch and the batch reloaded; a failure leaves the source rows for the caller to reload.
 			MeisaiMax = MeisaiAdp.Update(TmpdDS.PAIDMEISAI)
 		Catch ex As Exception
 			MsgBox(ex.Message)
-		Finally
-			'明細データの削除
-			HeadMax = MeisaiAdp.DeleteSyoninQuery(nFuriKbn, nFuriBan, &H9)
-
-			'手数料レコードの読み込み
-			MaxMeisai = MeisaiAdp.FillBy(PaiderNewDataSet.PAIDMEISAI, nFuriKbn, nFuriBan)
-			' When no rows are left in this batch, its header is deleted too.
-			If MaxMeisai = 0 Then
-				HeadMax = HeadAdp.DeleteQuery(nFuriKbn, nFuriBan)
-			Else
-				'取込データがある場合にのみ更新が必要
-				'再表示し、各種情報を設定する
-				Call HeadMeisaiKosin()
-			End If
+			Exit Sub
 		End Try
+		'明細データの削除
+		HeadMax = MeisaiAdp.DeleteSyoninQuery(nFuriKbn, nFuriBan, &H9)
+
+		'手数料レコードの読み込み
+		MaxMeisai = MeisaiAdp.FillBy(PaiderNewDataSet.PAIDMEISAI, nFuriKbn, nFuriBan)
+		' When no rows are left in this batch, its header is deleted too.
+		If MaxMeisai = 0 Then
+			HeadMax = HeadAdp.DeleteQuery(nFuriKbn, nFuriBan)
+		Else
+			'取込データがある場合にのみ更新が必要
+			'再表示し、各種情報を設定する
+			Call HeadMeisaiKosin()
+		End If
 	End Sub
 
 	Private Sub ZenginProc(ByVal sSndFileName As String)

@@ -413,6 +413,12 @@ Public Class TransferJobTests
                 Dim m = CType(f, PaidFuriMeisaiForm)
                 m.ButtonFaxSend.PerformClick()
                 m.ButtonSyonin.PerformClick()
+                ' A fee batch whose count is behind its lines: the moved line's number is taken, the
+                ' save fails, and the approved line stays in the request.
+                Db.Exec("UPDATE PAIDHEAD SET FuriSu = 1 WHERE Kubn = 2")
+                m.ButtonSKosin.PerformClick()
+                Assert.Equal("50000/9", Meisai("SihaKin", "Kubn = 1") & "/" & Meisai("S_State", "Kubn = 1"))
+                Db.Exec("UPDATE PAIDHEAD SET FuriSu = 2 WHERE Kubn = 2")
                 m.ButtonSKosin.PerformClick()
             End Sub), New Action(Of Form)(AddressOf SendFax), Approve("K-0002", 1))
             Instance(Of PaidFuriTitleForm)().ShowDialog()
